@@ -1,0 +1,2 @@
+Partial Class PatientDataSet
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents RemarkTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FamilyHistoryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CholesterolTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DiabeticTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SmokerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HeightTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WeighTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TelephoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AddrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Patient_IDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Last_nameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents First_nameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents pnlTop As System.Windows.Forms.Panel
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents btnP2Doc As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents btnStatistic As System.Windows.Forms.Button
+    Friend WithEvents btnComment As System.Windows.Forms.Button
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents rdoYearly As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoMonthly As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoWeekly As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoCompare As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoEvening As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoMorning As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoAll As System.Windows.Forms.RadioButton
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents rdoEvening2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoMorning2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoAll2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox11 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents LanguageBindingSource As System.Windows.Forms.BindingSource
+End Class
