@@ -272,6 +272,22 @@ Partial Public Class frmMain
         frmCalendar1.Show()
     End Sub
 
+    Private Sub btnFrom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFrom.Click
+        rdoTime.Checked = True
+        frmCalendar1.Top = Panel8.Top + Panel9.Top + tbFrom.Top
+        frmCalendar1.Left = Panel8.Left + Panel9.Left + tbFrom.Left
+        SelectedCombo = tbFrom
+        frmCalendar1.Show()
+    End Sub
+
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
+        rdoTime.Checked = True
+        frmCalendar1.Top = Panel8.Top + Panel9.Top + tbTo.Top
+        frmCalendar1.Left = Panel8.Left + Panel9.Left + tbTo.Left
+        SelectedCombo = tbTo
+        frmCalendar1.Show()
+    End Sub
+
     Private Sub ComboBox9_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         ComboBox11.SelectedIndexChanged, ComboBox9.SelectedIndexChanged, ComboBox10.SelectedIndexChanged, ComboBox12.SelectedIndexChanged
         If TabControl1.SelectedIndex = 2 Then

@@ -351,6 +351,9 @@ Partial Public Class frmMain
 
 #End Region
 
+    Private Sub btnGraph2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGraph2.Click
+    End Sub
+
     Public Sub ShowGraph()
         Try
             My.Forms.frmCalendar1.Hide()

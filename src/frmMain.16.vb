@@ -195,6 +195,18 @@ Partial Public Class frmMain
         End If
     End Sub
     ''' <summary>
+    ''' The patient page's fields are locked while browsing (bLock True) and open while a patient
+    ''' is added or edited.
+    ''' </summary>
+    Sub CPage1State(ByVal bLock As Boolean)
+        For Each box As TextBox In New TextBox() {First_nameTextBox, Last_nameTextBox, Patient_IDTextBox, AddrTextBox, TelephoneTextBox, WeighTextBox, HeightTextBox, SmokerTextBox, DiabeticTextBox, CholesterolTextBox, FamilyHistoryTextBox, RemarkTextBox, txtEmail}
+            box.ReadOnly = bLock
+        Next
+        ComboBox4.Enabled = Not bLock
+        btnBirth.Enabled = Not bLock
+    End Sub
+
+    ''' <summary>
     ''' States 1 and 2 allow only Save and Cancel. 1 also unlocks Patient_IDTextBox, 2 keeps it
     ''' locked. Case Else leaves btnPatient and txtSearch as they were.
     ''' </summary>

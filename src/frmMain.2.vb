@@ -7,6 +7,7 @@ Partial Public Class frmMain
     Public page_name As Integer = 0
     Public FActivegraph As Integer = 0 ' Kiem tra graph hien hanh
     Public FStrech As Integer = 0
+    Dim e_count As Integer
 
     ''' <summary>
     ''' Bound 7 means 8 bytes, indices 0 to 7, per device report.

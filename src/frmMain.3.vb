@@ -3015,7 +3015,6 @@ Partial Public Class frmMain
         '
         Me.BPBindingSource.DataMember = "BP"
         Me.BPBindingSource.DataSource = Me.PatientDataSet1
-        Me.BPBindingSource.Sort = "DATE"
         '
         'Label58
         '
@@ -3632,6 +3631,8 @@ Partial Public Class frmMain
         Me.Panel17.ResumeLayout(False)
         CType(Me.BPDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BPBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource takes a sort only once its list is bound, after EndInit.
+        Me.BPBindingSource.Sort = "DATE"
         CType(Me.pbxCorrelationhint, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PatientBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PatientBindingNavigator.ResumeLayout(False)

@@ -29,11 +29,25 @@ Partial Public Class frmMain
         End If
     End Function
 
-    Public Function VarPtr(ByVal e As Object) As Integer
+    ''' <summary>
+    ''' A byte as eight "0"/"1" characters, most significant bit first: 5 gives "00000101".
+    ''' </summary>
+    Function ByteToBin(ByVal e As Byte) As String
+        Return Convert.ToString(e, 2).PadLeft(8, "0"c)
+    End Function
+
+    ''' <summary>
+    ''' The value of a string of "0"/"1" characters, most significant bit first.
+    ''' </summary>
+    Function BinToByte(ByVal e As String) As Integer
+        Return Convert.ToInt32(e, 2)
+    End Function
+
+    Public Function VarPtr(ByVal e As Object) As Long
         Dim gch As GCHandle = GCHandle.Alloc(e, GCHandleType.Pinned)
         Dim pObj As IntPtr = gch.AddrOfPinnedObject()
         gch.Free()
-        Return pObj.ToInt32()
+        Return pObj.ToInt64()
     End Function
 
     ''' <summary>
