@@ -5,7 +5,7 @@ Imports System.IO
 ''' <summary>
 ''' The program reads and writes its files beside Application.StartupPath, which under the test
 ''' host is the host's folder; the files the build puts beside the program are copied there, and
-''' the database is made anew from Patient.sql.
+''' the database is made anew from Patient.sql and the settings are reset.
 ''' </summary>
 Public Module TestSupport
     Public Sub FreshDatabase()
@@ -14,5 +14,28 @@ Public Module TestSupport
             IO.File.Copy(Path.Combine(source, file), Path.Combine(Application.StartupPath, file), True)
         Next
         IO.File.Delete(Path.Combine(Application.StartupPath, "Patient.mdb"))
+        galdavio.My.Settings.Reset()
+    End Sub
+End Module
+
+Public Module MainFormSupport
+    ''' <summary>
+    ''' Starts the main window as My.Application does (its default instance, shown), over a fresh
+    ''' database unless keepDatabase; the window of an earlier test is closed first.
+    ''' </summary>
+    Public Function StartMainForm(Optional ByVal keepDatabase As Boolean = False) As galdavio.frmMain
+        CloseMainForm()
+        If Not keepDatabase Then FreshDatabase()
+        Dim main As galdavio.frmMain = galdavio.My.MyProject.Forms.frmMain
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Public Sub CloseMainForm()
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+        galdavio.My.MyProject.Forms.frmMain = Nothing
     End Sub
 End Module
