@@ -39,3 +39,36 @@ Public Module MainFormSupport
         galdavio.My.MyProject.Forms.frmMain = Nothing
     End Sub
 End Module
+
+''' <summary>
+''' Answers the modal windows a handler opens (message boxes, dialogs): while it is in use, every
+''' modal window that shows is closed with the next of the given results (the last one repeats),
+''' and its text is kept in Seen.
+''' </summary>
+Public Class DialogAnswerer
+    Implements IDisposable
+    Private WithEvents Timer As New Timer() With {.Interval = 50}
+    Private ReadOnly Answers As Queue(Of DialogResult)
+    Private LastAnswer As DialogResult
+    Public ReadOnly Seen As New List(Of String)
+
+    Public Sub New(ByVal ParamArray answers() As DialogResult)
+        Me.Answers = New Queue(Of DialogResult)(answers)
+        LastAnswer = If(answers.Length > 0, answers(answers.Length - 1), DialogResult.OK)
+        Timer.Start()
+    End Sub
+
+    Private Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer.Tick
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If form.Modal AndAlso form.Visible Then
+                Seen.Add(form.Text & "|" & String.Join("|", form.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                form.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), LastAnswer)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Timer.Stop()
+        Timer.Dispose()
+    End Sub
+End Class
