@@ -1,5 +1,6 @@
 ''' <summary>
-''' The start: the main window titled from the Language table, with the patients listed.
+''' The start: the main window titled from the Language table, with the patients listed,
+''' and its three pages open without an error.
 ''' </summary>
 Public Class StartTests
     <Fact>
@@ -15,6 +16,12 @@ Public Class StartTests
         Assert.Equal(2, main.PatientDataGridView.Rows.Count)
         Assert.Equal("P1", main.Patient_IDTextBox.Text)
         Assert.Equal("Ann", main.First_nameTextBox.Text)
+        Using answer As New DialogAnswerer(DialogResult.OK)
+            main.btnGraph.PerformClick()
+            main.btnTable.PerformClick()
+            main.btnPatient.PerformClick()
+            Assert.Empty(answer.Seen)
+        End Using
         CloseMainForm()
     End Sub
 End Class
