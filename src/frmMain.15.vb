@@ -352,6 +352,166 @@ Partial Public Class frmMain
 #End Region
 
     Private Sub btnGraph2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGraph2.Click
+        Dim DRAll() As DataRow
+        Dim DREvening() As DataRow
+        Dim DTSYS, DTDIA, DTPulse As DataTable
+        Dim Rw, RwS, RwD, RwP As DataRow
+        Dim Cnt, Pos As Integer
+        Dim GSYS As WebChart.LineChart
+        Dim GDIA As WebChart.LineChart
+        Dim GPulse As WebChart.LineChart
+        Dim V1, V2 As String
+        Dim Height As Integer
+        Dim Width As Integer
+
+        If PatientBindingSource.Position < 0 Then
+            PictureBox1.Image = Nothing
+            PictureBox2.Image = Nothing
+            PictureBox3.Image = Nothing
+            Exit Sub
+        End If
+        FActivegraph = 1
+        pnlNextData.Visible = True
+        txtFirst.Visible = False
+        txtLast.Visible = False
+        txtfirst1.Visible = True
+        txtlast1.Visible = True
+        If rdoWeekly.Checked Then
+            ShowAVGWeek()
+            Exit Sub
+        ElseIf rdoMonthly.Checked Then
+            ShowAVGMonth()
+            Exit Sub
+        ElseIf rdoYearly.Checked Then
+            ShowAVGYEAR()
+            Exit Sub
+        End If
+
+        ChangeStrech()
+        If FStrech = 0 Then
+            Button2.Visible = True
+            Button3.Visible = False
+        Else
+            Button2.Visible = False
+            Button3.Visible = True
+        End If
+        PictureBox1.Visible = True
+        PictureBox2.Visible = True
+        PictureBox3.Visible = False
+        rdoCompare.Visible = True
+
+        ' One column per reading, in date and time order. Compare puts the morning readings
+        ' (FFilter) in row 1 and the evening readings (FFilter1) in row 2 of the same columns.
+        If rdoCompare.Checked Then
+            DRAll = Me.PatientDataSet1.BP.Select("(" + FFilter + ") or (" + FFilter1 + ")", "DATE,TIME")
+            DREvening = Me.PatientDataSet1.BP.Select(FFilter1, "DATE,TIME")
+            V2 = DisplayName("Morning") + "," + DisplayName("Evening")
+        Else
+            DRAll = Me.PatientDataSet1.BP.Select(FFilter, "DATE,TIME")
+            DREvening = New DataRow() {}
+            V2 = ""
+        End If
+        FFoundrowCount1 = DRAll.Length
+        If (Val(txtfirst1.Text) > FFoundrowCount1 Or Val(txtfirst1.Text) = 0) Then
+            If FFoundrowCount1 = 0 Then
+                txtfirst1.Text = 0
+                txtlast1.Text = 0
+            Else
+                txtfirst1.Text = 1
+            End If
+            btnLast20.Enabled = False
+            btnNext20.Enabled = False
+        End If
+        If Val(txtfirst1.Text) > 120 Then btnLast20.Enabled = True Else btnLast20.Enabled = False
+        If Val(txtfirst1.Text) <= 1 Then
+            If FFoundrowCount1 > 120 Then
+                txtlast1.Text = 120
+                btnNext20.Enabled = True
+            Else
+                txtlast1.Text = FFoundrowCount1
+                btnNext20.Enabled = False
+            End If
+        Else
+            If FFoundrowCount1 > Val(txtlast1.Text) Then btnNext20.Enabled = True Else btnNext20.Enabled = False
+        End If
+
+        DTSYS = New DataTable
+        DTDIA = New DataTable
+        DTPulse = New DataTable
+        If Val(txtfirst1.Text) > 0 And Val(txtlast1.Text) > 0 Then
+            For Cnt = Val(txtfirst1.Text) - 1 To Val(txtlast1.Text) - 1
+                DTSYS.Columns.Add()
+                DTDIA.Columns.Add()
+                DTPulse.Columns.Add()
+            Next
+            ' Row 0 holds the keys the chart prints under its axis: DATE and TIME as yyyyMMddHHmm.
+            RwS = DTSYS.NewRow
+            RwD = DTDIA.NewRow
+            RwP = DTPulse.NewRow
+            For Cnt = 0 To DTSYS.Columns.Count - 1
+                Rw = DRAll(Val(txtfirst1.Text) - 1 + Cnt)
+                RwS(Cnt) = Rw("DATE").ToString + Rw("TIME").ToString
+                RwD(Cnt) = RwS(Cnt)
+                RwP(Cnt) = RwS(Cnt)
+            Next
+            DTSYS.Rows.Add(RwS)
+            DTDIA.Rows.Add(RwD)
+            DTPulse.Rows.Add(RwP)
+            For Pos = 1 To IIf(rdoCompare.Checked, 2, 1)
+                RwS = DTSYS.NewRow
+                RwD = DTDIA.NewRow
+                RwP = DTPulse.NewRow
+                For Cnt = 0 To DTSYS.Columns.Count - 1
+                    Rw = DRAll(Val(txtfirst1.Text) - 1 + Cnt)
+                    ' Row 2 takes the evening readings, row 1 all others.
+                    If (Array.IndexOf(DREvening, Rw) >= 0) = (Pos = 2) Then
+                        RwS(Cnt) = Rw("SYS")
+                        RwD(Cnt) = Rw("DIA")
+                        RwP(Cnt) = Rw("PULSE")
+                    End If
+                Next
+                DTSYS.Rows.Add(RwS)
+                DTDIA.Rows.Add(RwD)
+                DTPulse.Rows.Add(RwP)
+            Next
+        End If
+
+        Select Case FStrech
+            Case 0
+                Width = 20 + DTSYS.Columns.Count * 20
+            Case 1
+                Width = 80 + DTSYS.Columns.Count * 80
+        End Select
+        If Width < Panel4.Width Then Width = Panel4.Width
+        PictureBox1.Width = Panel4.Width - 30
+        Height = CInt((Panel4.Height - PictureBox1.Top - 30) / 3)
+        PictureBox1.Height = Height
+        V1 = DisplayName("P2_SYS") + " " + DisplayName("P2_mmHg")
+        GSYS = New WebChart.LineChart(Width - 30, Height, DTSYS, False, V1, 200, False, V2)
+        GSYS.DashStyle = System.Drawing.Drawing2D.DashStyle.Solid
+        GSYS.LineWidth = 5
+        GSYS.ShowImage(PictureBox1.Image)
+
+        V1 = DisplayName("P2_DIA") + " " + DisplayName("P2_mmHg")
+        PictureBox2.Width = Panel4.Width - 30
+        PictureBox2.Height = Height
+        PictureBox2.Top = PictureBox1.Top + Height
+        PictureBox2.Left = PictureBox1.Left
+        GDIA = New WebChart.LineChart(Width - 30, Height, DTDIA, False, V1, 200, False, V2)
+        GDIA.DashStyle = System.Drawing.Drawing2D.DashStyle.Solid
+        GDIA.LineWidth = 5
+        GDIA.ShowImage(PictureBox2.Image)
+
+        V1 = DisplayName("ST_pulse") + " " + DisplayName("Pmin")
+        PictureBox3.Width = Panel4.Width - 30
+        PictureBox3.Height = Height
+        PictureBox3.Top = PictureBox1.Top + (2 * Height)
+        PictureBox3.Left = PictureBox1.Left
+        GPulse = New WebChart.LineChart(Width - 30, Height, DTPulse, True, V1, 100, False, V2)
+        GPulse.DashStyle = System.Drawing.Drawing2D.DashStyle.Solid
+        GPulse.LineWidth = 5
+        GPulse.ShowImage(PictureBox3.Image)
+        PictureBox3.Visible = True
     End Sub
 
     Public Sub ShowGraph()
