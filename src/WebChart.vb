@@ -12,8 +12,9 @@ Public Class WebChart
     Public Shared Sub drawInit(ByRef G As Graphics, ByRef BMP As Bitmap, ByVal width As Integer, ByVal height As Integer)
 
         ' G and BMP are both returned ByRef. Every chart calls this from its constructor before
-        ' reading BMP.Width and BMP.Height.
-        BMP = New Bitmap(width, height, PixelFormat.Format24bppRgb)
+        ' reading BMP.Width and BMP.Height. 32 bits a pixel: Mono shows a 24-bit bitmap drawn at
+        ' its own size (stretched view, charts narrower than the panel) as blank.
+        BMP = New Bitmap(width, height, PixelFormat.Format32bppRgb)
         G = Graphics.FromImage(BMP)
 
         Dim myBrush As New SolidBrush(Color.FromArgb(0, 224, 224, 224))
