@@ -101,6 +101,8 @@ Public Class Form2
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        ' The graphs and FormatDate read these controls, so they go back to the kept choices.
+        Form2_Load(sender, e)
         Me.Close()
     End Sub
 End Class
