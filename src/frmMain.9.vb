@@ -3,6 +3,28 @@ Partial Public Class frmMain
 
     Private b As Integer
 
+    ''' <summary>
+    ''' Takes the readings from the monitor into frmZone1 and frmZone2. With no monitor found, or a
+    ''' transfer that did not succeed, the progress window closes and the message for it shows.
+    ''' </summary>
+    Private Sub btnTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransfer.Click
+        FSuccess = False
+        FRestart = False
+        frmProgress.ProgressBar1.Value = 0
+        frmProgress.ProgressBar1.Maximum = 10
+        frmProgress.Show()
+        frmProgress.Refresh()
+        DoTransfer()
+        If FSuccess = False Then
+            frmProgress.Close()
+            If MyDeviceDetected Or FRestart Then
+                MsgBox(DisplayName("Msg_DataForwardingfailure"))
+            Else
+                MsgBox(DisplayName("Msg_No USBdeviceisdetected"))
+            End If
+        End If
+    End Sub
+
     Private Sub DoTransfer()
         Try
             Dim i As Integer, j As Integer, iY As Integer, iM As Integer, iD As Integer, l As Integer

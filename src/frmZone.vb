@@ -38,6 +38,11 @@ Public Class frmZone
         Me.Readings = table
         source.DataSource = Me.PatientDataSet1
         source.DataMember = table.TableName
+        ' The columns DoTransfer titles (0 to 4) exist before the window first shows.
+        grid.AutoGenerateColumns = False
+        For Each name As String In New String() {"DATE", "TIME", "SYS", "DIA", "PULSE"}
+            grid.Columns.Add(New System.Windows.Forms.DataGridViewTextBoxColumn() With {.Name = name, .DataPropertyName = name, .HeaderText = name})
+        Next
         grid.DataSource = source
         grid.SetBounds(10, 70, 560, 320)
         grid.AllowUserToAddRows = False

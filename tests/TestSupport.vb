@@ -61,7 +61,7 @@ Public Class DialogAnswerer
     Private Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer.Tick
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If form.Modal AndAlso form.Visible Then
-                Seen.Add(form.Text & "|" & String.Join("|", form.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                Seen.Add(form.Text & "|" & String.Join("|", form.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & MessageText(form))
                 form.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), LastAnswer)
             End If
         Next
@@ -72,3 +72,14 @@ Public Class DialogAnswerer
         Timer.Dispose()
     End Sub
 End Class
+
+Public Module MessageBoxSupport
+    ''' <summary>
+    ''' The message of a message box, after a "|"; Mono draws it, so it is no control's Text (it is
+    ''' kept in the form's msgbox_text). Empty for other windows.
+    ''' </summary>
+    Public Function MessageText(ByVal form As Form) As String
+        Dim field As Reflection.FieldInfo = form.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Return If(field Is Nothing, "", "|" & CStr(field.GetValue(form)))
+    End Function
+End Module

@@ -53,6 +53,17 @@ Namespace My
                 Me("WHO") = value
             End Set
         End Property
+
+        ' The file of readings the monitor stand-in (stubs/Hid.vb) holds; relative to the program's folder.
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("monitor.txt")>
+        Public Property MonitorFile() As String
+            Get
+                Return CType(Me("MonitorFile"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("MonitorFile") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>

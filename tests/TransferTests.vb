@@ -1,0 +1,53 @@
+''' <summary>
+''' Readings from the monitor (the stand-in reads them from the file My.Settings.MonitorFile names):
+''' btnTransfer runs DoTransfer, which decodes the monitor's frame into frmZone1 and frmZone2.
+''' </summary>
+Public Class TransferTests
+    Private ReadOnly Readings As String = IO.Path.GetTempFileName()
+
+    ''' <summary>Starts the main window with one patient, puts the lines in the monitor and presses btnTransfer.</summary>
+    Private Function Transfer(ByVal ParamArray lines() As String) As List(Of String)
+        FreshDatabase()
+        Dim data As New galdavio.PatientDataSet1()
+        data.Patient.Rows.Add(Nothing, "Ann.Lee", "P1", "Ann", "Lee")
+        data.Patient.Rows.Add(Nothing, "Bo.Kim", "P2", "Bo", "Kim")
+        Call New galdavio.PatientDataSet1TableAdapters.PatientTableAdapter().Update(data.Patient)
+        StartMainForm(keepDatabase:=True)
+        If lines.Length > 0 Then IO.File.WriteAllLines(Readings, lines) Else IO.File.Delete(Readings)
+        galdavio.My.Settings.MonitorFile = Readings
+        Using answer As New DialogAnswerer(DialogResult.OK)
+            galdavio.My.MyProject.Forms.frmMain.btnTransfer.PerformClick()
+            Return answer.Seen
+        End Using
+    End Function
+
+    Private Shared Function Zone1() As galdavio.PatientDataSet1.Temp1DataTable
+        Return galdavio.My.MyProject.Forms.frmZone1.PatientDataSet1.Temp1
+    End Function
+
+    <Fact>
+    Public Sub ReadingsOfBothZonesAreStoredUnderTheChosenPatientAndShownOnTheTablePage()
+        Dim seen As List(Of String) = Transfer("1 2025-03-14 21:05 300 95 72 IHB", "1 2025-03-13 08:30 128 82 64 -",
+                                               "2 2025-03-12 07:00 141 91 101 BBP", "2 2025-02-28 19:45 118 76 55 -", "2 2024-12-31 23:59 122 80 60 -")
+        Assert.Empty(seen)
+        Dim zone1 As galdavio.frmZone1 = galdavio.My.MyProject.Forms.frmZone1
+        Dim zone2 As galdavio.frmZone2 = galdavio.My.MyProject.Forms.frmZone2
+        Assert.True(zone1.Visible)
+        Assert.True(zone2.Visible)
+        Assert.Equal("Memory zone 1: 2 readings", zone1.lblCount.Text)
+        Assert.Equal("Memory zone 2: 3 readings", zone2.lblCount.Text)
+        zone1.cboID.SelectedItem = "P2"
+        zone1.btnSave.PerformClick()
+        zone2.cboID.SelectedItem = "P2"
+        zone2.btnSave.PerformClick()
+
+        Dim main As galdavio.frmMain = galdavio.My.MyProject.Forms.frmMain
+        main.PatientDataGridView.CurrentCell = main.PatientDataGridView.Rows(1).Cells(0)
+        main.btnTable.PerformClick()
+        Dim shown = main.BPDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView).Row).
+            Select(Function(r) String.Join(" ", r("Patient_ID"), r("DATE"), r("TIME"), r("SYS"), r("DIA"), r("PULSE"), r("IHB"), r("BBP"))).ToList()
+        Assert.Equal({"P2 20250314 2105 300 95 72 ● ", "P2 20250313 0830 128 82 64  ", "P2 20250312 0700 141 91 101  ●",
+                      "P2 20250228 1945 118 76 55  ", "P2 20241231 2359 122 80 60  "}.OrderBy(Function(s) s), shown.OrderBy(Function(s) s))
+        CloseMainForm()
+    End Sub
+End Class
