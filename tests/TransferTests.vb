@@ -21,8 +21,9 @@ Public Class TransferTests
         End Using
     End Function
 
-    Private Shared Function Zone1() As galdavio.PatientDataSet1.Temp1DataTable
-        Return galdavio.My.MyProject.Forms.frmZone1.PatientDataSet1.Temp1
+    ''' <summary>The readings frmZone1 holds.</summary>
+    Private Shared Function Zone1() As IEnumerable(Of DataRow)
+        Return galdavio.My.MyProject.Forms.frmZone1.PatientDataSet1.Temp1.Rows.Cast(Of DataRow)()
     End Function
 
     <Fact>
@@ -48,6 +49,45 @@ Public Class TransferTests
             Select(Function(r) String.Join(" ", r("Patient_ID"), r("DATE"), r("TIME"), r("SYS"), r("DIA"), r("PULSE"), r("IHB"), r("BBP"))).ToList()
         Assert.Equal({"P2 20250314 2105 300 95 72 ● ", "P2 20250313 0830 128 82 64  ", "P2 20250312 0700 141 91 101  ●",
                       "P2 20250228 1945 118 76 55  ", "P2 20241231 2359 122 80 60  "}.OrderBy(Function(s) s), shown.OrderBy(Function(s) s))
+        CloseMainForm()
+    End Sub
+
+    <Fact>
+    Public Sub YearComesFromTheBaseFromTheYearBitsOrIsInferredFromToday()
+        ' All readings dated: the monitor sends a year base (19) and offsets from it.
+        Transfer("1 2025-03-14 08:30 120 80 60", "1 2019-12-31 20:00 120 80 60")
+        Assert.Equal({"20250314 2025 03 14 11", "20191231 2019 12 31 53"}, Zone1().Select(Function(r) String.Join(" ", r("DATE"), r("YEAR"), r("MONTH"), r("DAY"), r("WEEK"))))
+
+        ' One reading without a year: base 0, seven year bits in the month and day bytes, and the
+        ' undated readings (newest first) take this year or, once past today, the year before.
+        Dim today As Date = Date.Today, tomorrow As Date = Date.Today.AddDays(1)
+        Transfer("1 " & today.ToString("MM-dd") & " 08:30 120 80 60", "1 " & tomorrow.ToString("MM-dd") & " 08:30 120 80 60", "2 2024-02-29 08:30 120 80 60")
+        Assert.Equal({today.ToString("yyyyMMdd"), tomorrow.AddYears(-1).ToString("yyyyMMdd")}, Zone1().Select(Function(r) r("DATE").ToString()))
+        Dim zone2 As DataRow = galdavio.My.MyProject.Forms.frmZone2.PatientDataSet1.Temp2(0)
+        Assert.Equal("20240229 2024 02 29", String.Join(" ", zone2("DATE"), zone2("YEAR"), zone2("MONTH"), zone2("DAY")))
+        CloseMainForm()
+    End Sub
+
+    <Fact>
+    Public Sub FlagBitsMarkTheirColumnsAndTheLastIsTheNinthSystolicBit()
+        Transfer("1 2025-03-14 08:30 300 95 120 IHB,HSD,MOVEMENT,PC,BBP", "1 2025-03-13 08:30 255 80 50 -")
+        Dim marks As Func(Of DataRow, String) = Function(r) String.Join(" ", {"SYS", "map", "IHB", "HSD", "MOVEMENT", "PC", "BBP", "TACH", "BRAD"}.Select(Function(c) If(r.IsNull(c), "-", r(c).ToString())))
+        Assert.Equal({"300 163 ● ● ● ● ● ● -", "255 138 - - - - - - ●"}, Zone1().Select(marks))
+        CloseMainForm()
+    End Sub
+
+    <Fact>
+    Public Sub AChecksumMismatchIsAskedForAgainAndFourFailTheTransfer()
+        ' The first sending arrives damaged; only an answer of &H5B makes the monitor send it again.
+        Assert.Empty(Transfer("damaged 1", "1 2025-03-14 08:30 120 80 60"))
+        Assert.Equal({"20250314"}, Zone1().Select(Function(r) r("DATE").ToString()))
+        Assert.Equal({"galdavio|OK|The data transfer failed."}, Transfer("damaged 4", "1 2025-03-14 08:30 120 80 60"))
+        CloseMainForm()
+    End Sub
+
+    <Fact>
+    Public Sub WithoutTheReadingsFileNoDeviceIsFound()
+        Assert.Equal({"galdavio|OK|No USB device is detected."}, Transfer())
         CloseMainForm()
     End Sub
 End Class
