@@ -65,6 +65,8 @@ Public Class frmZone
                 If bp.Columns.Contains(column.ColumnName) Then row(column.ColumnName) = reading(column)
             Next
             row("Patient_ID") = cboID.Text
+            ' The table page shows PC, TACH and BRAD from the BP columns PS, DATE1 and check.
+            row("PS") = reading("PC") : row("DATE1") = reading("TACH") : row("check") = reading("BRAD")
             bp.Rows.Add(row)
         Next
         frmMain.BPTableAdapter.Update(bp)

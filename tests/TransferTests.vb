@@ -28,13 +28,12 @@ Public Class TransferTests
 
     <Fact>
     Public Sub ReadingsOfBothZonesAreStoredUnderTheChosenPatientAndShownOnTheTablePage()
-        Dim seen As List(Of String) = Transfer("1 2025-03-14 21:05 300 95 72 IHB", "1 2025-03-13 08:30 128 82 64 -",
-                                               "2 2025-03-12 07:00 141 91 101 BBP", "2 2025-02-28 19:45 118 76 55 -", "2 2024-12-31 23:59 122 80 60 -")
+        Dim seen As List(Of String) = Transfer("1 2025-03-14 21:05 300 95 72 IHB", "1 2025-03-13 08:30 128 82 64 PC",
+                                               "2 2025-03-12 07:00 141 91 101 BBP", "2 2025-02-28 19:45 118 76 55 -", "2 2024-12-31 23:59 122 80 60 HSD")
         Assert.Empty(seen)
         Dim zone1 As galdavio.frmZone1 = galdavio.My.MyProject.Forms.frmZone1
         Dim zone2 As galdavio.frmZone2 = galdavio.My.MyProject.Forms.frmZone2
-        Assert.True(zone1.Visible)
-        Assert.True(zone2.Visible)
+        Assert.True(zone1.Visible And zone2.Visible)
         Assert.Equal("Memory zone 1: 2 readings", zone1.lblCount.Text)
         Assert.Equal("Memory zone 2: 3 readings", zone2.lblCount.Text)
         zone1.cboID.SelectedItem = "P2"
@@ -42,13 +41,14 @@ Public Class TransferTests
         zone2.cboID.SelectedItem = "P2"
         zone2.btnSave.PerformClick()
 
+        ' Bo Kim's readings on the table page: DATE, TIME, SYS, DIA, PULSE, MAP, IHB, ARR, AFib, PC, TACH, BRAD, HSD.
         Dim main As galdavio.frmMain = galdavio.My.MyProject.Forms.frmMain
         main.PatientDataGridView.CurrentCell = main.PatientDataGridView.Rows(1).Cells(0)
         main.btnTable.PerformClick()
-        Dim shown = main.BPDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView).Row).
-            Select(Function(r) String.Join(" ", r("Patient_ID"), r("DATE"), r("TIME"), r("SYS"), r("DIA"), r("PULSE"), r("IHB"), r("BBP"))).ToList()
-        Assert.Equal({"P2 20250314 2105 300 95 72 ● ", "P2 20250313 0830 128 82 64  ", "P2 20250312 0700 141 91 101  ●",
-                      "P2 20250228 1945 118 76 55  ", "P2 20241231 2359 122 80 60  "}.OrderBy(Function(s) s), shown.OrderBy(Function(s) s))
+        Dim shown = main.BPDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Skip(1).Take(13).Select(Function(c) c.FormattedValue)))
+        Assert.Equal({"31/12/2024|23:59|122|80|60|94|||||||●", "28/02/2025|19:45|118|76|55|90||||||●|",
+                      "12/03/2025|07:00|141|91|101|107|||●||●||", "13/03/2025|08:30|128|82|64|97||||●|||",
+                      "14/03/2025|21:05|300|95|72|163|●|●|||||"}, shown)
         CloseMainForm()
     End Sub
 
