@@ -3,9 +3,14 @@
 ''' btnTransfer runs DoTransfer, which decodes the monitor's frame into frmZone1 and frmZone2.
 ''' </summary>
 Public Class TransferTests
+    Implements IDisposable
     Private ReadOnly Readings As String = IO.Path.GetTempFileName()
 
-    ''' <summary>Starts the main window with one patient, puts the lines in the monitor and presses btnTransfer.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        IO.File.Delete(Readings)
+    End Sub
+
+    ''' <summary>Starts the main window with two patients, puts the lines in the monitor (none: no file) and presses btnTransfer.</summary>
     Private Function Transfer(ByVal ParamArray lines() As String) As List(Of String)
         FreshDatabase()
         Dim data As New galdavio.PatientDataSet1()
