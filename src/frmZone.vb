@@ -38,6 +38,11 @@ Public Class frmZone
         Me.Readings = table
         source.DataSource = Me.PatientDataSet1
         source.DataMember = table.TableName
+        ' The columns DoTransfer titles (0 to 4) exist before the window first shows.
+        grid.AutoGenerateColumns = False
+        For Each name As String In New String() {"DATE", "TIME", "SYS", "DIA", "PULSE"}
+            grid.Columns.Add(New System.Windows.Forms.DataGridViewTextBoxColumn() With {.Name = name, .DataPropertyName = name, .HeaderText = name})
+        Next
         grid.DataSource = source
         grid.SetBounds(10, 70, 560, 320)
         grid.AllowUserToAddRows = False
@@ -60,6 +65,8 @@ Public Class frmZone
                 If bp.Columns.Contains(column.ColumnName) Then row(column.ColumnName) = reading(column)
             Next
             row("Patient_ID") = cboID.Text
+            ' The table page shows PC, TACH and BRAD from the BP columns PS, DATE1 and check.
+            row("PS") = reading("PC") : row("DATE1") = reading("TACH") : row("check") = reading("BRAD")
             bp.Rows.Add(row)
         Next
         frmMain.BPTableAdapter.Update(bp)
