@@ -52,7 +52,7 @@ Partial Public Class frmMain
         e.Graphics.FillRectangle(FillBrush, LeftMargin, TopMargin, Width, 60)
         ' The logo file must exist in the jpg folder beside the executable. Otherwise
         ' Image.FromFile throws and the page is not printed.
-        pic = System.Drawing.Image.FromFile(Application.StartupPath & "\jpg\Galdavio-Logo_small1_blue_170.jpg")
+        pic = System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "jpg", "Galdavio-Logo_small1_blue_170.jpg"))
         e.Graphics.DrawImage(pic, LeftMargin + 10, TopMargin)
 
         e.Graphics.DrawString(FormatNow, myFont, Brushes.Black, LeftMargin + Width - 80, TopMargin + 30)

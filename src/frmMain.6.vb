@@ -156,6 +156,8 @@ Partial Public Class frmMain
                 ' Only an OK from the preview sends the document to the printer.
                 If re = DialogResult.OK Then
                     PrintPreviewDialog1.Close()
+                    ' Mono's preview leaves its own controller on the document; print through the standard one.
+                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
                     PrintDocument1.Print()
                 Else
                 End If
@@ -175,6 +177,7 @@ Partial Public Class frmMain
                 re = PrintPreviewDialog1.ShowDialog
                 If re = DialogResult.OK Then
                     PrintPreviewDialog1.Close()
+                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
                     PrintDocument1.Print()
                 Else
                 End If

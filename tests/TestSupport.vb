@@ -72,3 +72,17 @@ Public Class DialogAnswerer
         Timer.Dispose()
     End Sub
 End Class
+
+Public Module PictureSupport
+    ''' <summary>
+    ''' Copies the jpg folder the build puts beside the program (button bitmaps, the print
+    ''' header's logo) to the test host's folder, where the program looks for it.
+    ''' </summary>
+    Public Sub CopyPictures()
+        Dim target As String = Path.Combine(Application.StartupPath, "jpg")
+        Directory.CreateDirectory(target)
+        For Each file As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "jpg"))
+            IO.File.Copy(file, Path.Combine(target, Path.GetFileName(file)), True)
+        Next
+    End Sub
+End Module
