@@ -173,6 +173,7 @@ Partial Public Class frmMain
             Dim bm As New Bitmap(Panel1.Width, Panel1.Height)
             Dim rectToDraw As Rectangle = New Rectangle(0, 0, Panel1.Width, Panel1.Height)
             Panel1.DrawToBitmap(bm, rectToDraw)
+            DrawChildrenToBitmap(Panel1, bm, Point.Empty)
             '將Picture side copy 落來
 
             Dim ps As New PictureBox
@@ -220,6 +221,7 @@ Partial Public Class frmMain
             ' below the patient band and filter box.
             Dim rectTodraw As Rectangle = New Rectangle(0, 0, Me.Panel4.Width, Me.Panel4.Height)
             Me.Panel4.DrawToBitmap(bm, rectTodraw)
+            DrawChildrenToBitmap(Panel4, bm, Point.Empty)
             Dim ps As New PictureBox
             ps.Width = Width
             ps.Height = Height - 230
@@ -420,5 +422,56 @@ Partial Public Class frmMain
 
 
     End Sub
+
+    ''' <summary>
+    ''' Draws the visible children of a control (and theirs) onto a bitmap that DrawToBitmap drew
+    ''' the control on at the given place, the lowest in the z-order first. Mono's
+    ''' Control.DrawToBitmap draws only the control itself; on Windows it has drawn the children
+    ''' already, and drawing them again gives the same picture.
+    ''' </summary>
+    Private Sub DrawChildrenToBitmap(ByVal parent As Control, ByVal bm As Bitmap, ByVal at As Point)
+        For i As Integer = parent.Controls.Count - 1 To 0 Step -1
+            Dim child As Control = parent.Controls(i)
+            If child.Visible Then
+                Dim place As New Rectangle(at.X + child.Left, at.Y + child.Top, child.Width, child.Height)
+                child.DrawToBitmap(bm, place)
+                DrawChildrenToBitmap(child, bm, place.Location)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono only (nothing general works there): libgdiplus's printer graphics places text in
+    ''' points while lines, boxes and images are in hundredths of an inch, and Mono's preview
+    ''' pages are portrait at 100 dpi, so landscape pages lose their right side. Each page is
+    ''' drawn as the preview draws it, on a bitmap at the printer's resolution turned with the
+    ''' paper, and the bitmap is printed.
+    ''' </summary>
+    Friend Class PageImagePrintController
+        Inherits System.Drawing.Printing.StandardPrintController
+        Private printer As Graphics
+        Private page As Bitmap
+        Private pageSize As Size
+
+        Public Overrides Function OnStartPage(ByVal document As System.Drawing.Printing.PrintDocument, ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Graphics
+            printer = MyBase.OnStartPage(document, e)
+            pageSize = New Size(e.PageSettings.PaperSize.Width, e.PageSettings.PaperSize.Height)
+            If e.PageSettings.Landscape Then pageSize = New Size(pageSize.Height, pageSize.Width)
+            Dim dpi As Integer = e.PageSettings.PrinterResolution.X
+            page = New Bitmap(pageSize.Width * dpi \ 100, pageSize.Height * dpi \ 100)
+            page.SetResolution(dpi, dpi)
+            Dim g As Graphics = Graphics.FromImage(page)
+            g.Clear(Color.White)
+            g.ScaleTransform(dpi / 100.0F, dpi / 100.0F)
+            Return g
+        End Function
+
+        Public Overrides Sub OnEndPage(ByVal document As System.Drawing.Printing.PrintDocument, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+            e.Graphics.Dispose()
+            printer.DrawImage(page, New Rectangle(Point.Empty, pageSize))
+            page.Dispose()
+            MyBase.OnEndPage(document, e)
+        End Sub
+    End Class
 
 End Class

@@ -156,8 +156,8 @@ Partial Public Class frmMain
                 ' Only an OK from the preview sends the document to the printer.
                 If re = DialogResult.OK Then
                     PrintPreviewDialog1.Close()
-                    ' Mono's preview leaves its own controller on the document; print through the standard one.
-                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
+                    ' Mono's preview leaves its own controller on the document; print through one that prints the pages as previewed.
+                    If Type.GetType("Mono.Runtime") IsNot Nothing Then PrintDocument1.PrintController = New PageImagePrintController()
                     PrintDocument1.Print()
                 Else
                 End If
@@ -177,7 +177,7 @@ Partial Public Class frmMain
                 re = PrintPreviewDialog1.ShowDialog
                 If re = DialogResult.OK Then
                     PrintPreviewDialog1.Close()
-                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
+                    If Type.GetType("Mono.Runtime") IsNot Nothing Then PrintDocument1.PrintController = New PageImagePrintController()
                     PrintDocument1.Print()
                 Else
                 End If

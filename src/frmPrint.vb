@@ -76,7 +76,7 @@ Public Class frmPrint
             iPulse = Math.Round(iPulse / (foundRows.GetUpperBound(0) + 1), MidpointRounding.AwayFromZero)
             If frmMain.PrintPreviewDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 frmMain.PrintPreviewDialog1.Close()
-                frmMain.PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then frmMain.PrintDocument1.PrintController = New frmMain.PageImagePrintController()
                 frmMain.PrintDocument1.Print()
             End If
             Me.Close()

@@ -20,8 +20,8 @@ Public Class PrintTests
     End Function
 
     ''' <summary>Runs a print job, answering the print dialog and the preview with OK; returns
-    ''' the printed PDF's text, pages separated by form feeds.</summary>
-    Private Function PrintedText(ByVal job As Action, ByVal answer As DialogAnswerer) As String
+    ''' the printed PDF's pages as images at 50 dpi (under Mono the pages are printed as images).</summary>
+    Private Function PrintedPages(ByVal job As Action, ByVal answer As DialogAnswerer) As List(Of Bitmap)
         IO.Directory.CreateDirectory(PdfFolder)
         Dim before As New HashSet(Of String)(IO.Directory.GetFiles(PdfFolder, "*.pdf"))
         job()
@@ -37,19 +37,35 @@ Public Class PrintTests
             End If
         Next
         Assert.NotNull(printed)
-        Dim text As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & printed & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim result As String = text.StandardOutput.ReadToEnd()
-        text.WaitForExit()
-        Return result
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "galdavio-print-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Process.Start("pdftoppm", "-r 50 -png """ & printed & """ """ & IO.Path.Combine(folder, "page") & """").WaitForExit()
+        Dim pages As List(Of Bitmap) = IO.Directory.GetFiles(folder).OrderBy(Function(f) f).Select(Function(f) New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(f)))).ToList()
+        IO.Directory.Delete(folder, True)
+        Return pages
+    End Function
+
+    ''' <summary>Whether the page has dark marks (text, lines) between the given fractions of its
+    ''' width and height.</summary>
+    Private Function Marked(ByVal page As Bitmap, ByVal left As Double, ByVal top As Double, ByVal right As Double, ByVal bottom As Double) As Boolean
+        For y As Integer = CInt(top * page.Height) To CInt(bottom * page.Height) - 1
+            For x As Integer = CInt(left * page.Width) To CInt(right * page.Width) - 1
+                If page.GetPixel(x, y).R < 128 Then Return True
+            Next
+        Next
+        Return False
     End Function
 
     <Fact>
     Public Sub PatientPageIsPreviewedAndPrintedOnOnePage()
         Dim main As galdavio.frmMain = StartWithReadings(2)
         Dim answer As New DialogAnswerer(DialogResult.OK)
-        Dim text As String = PrintedText(Sub() main.btnPrint.PerformClick(), answer)
+        Dim pages As List(Of Bitmap) = PrintedPages(Sub() main.btnPrint.PerformClick(), answer)
         Assert.Equal(2, answer.Seen.Count)
-        Assert.Equal(1, text.Count(Function(c) c = vbFormFeed))
+        Assert.Equal(1, pages.Count)
+        ' Landscape: the date at the header's right end, the patient panel's fields below it.
+        Assert.True(Marked(pages(0), 0.85, 0.12, 0.95, 0.19))
+        Assert.True(Marked(pages(0), 0.1, 0.25, 0.9, 0.9))
         CloseMainForm()
     End Sub
 
@@ -57,11 +73,11 @@ Public Class PrintTests
     Public Sub GraphPageIsPrintedWithThePatientBand()
         Dim main As galdavio.frmMain = StartWithReadings(2)
         main.btnGraph.PerformClick()
-        Dim text As String = PrintedText(Sub() main.btnPrint.PerformClick(), New DialogAnswerer(DialogResult.OK))
-        Assert.Equal(1, text.Count(Function(c) c = vbFormFeed))
-        Assert.Contains("Ann", text)
-        Assert.Contains("P1", text)
-        Assert.Contains("All readings", text)
+        Dim pages As List(Of Bitmap) = PrintedPages(Sub() main.btnPrint.PerformClick(), New DialogAnswerer(DialogResult.OK))
+        Assert.Equal(1, pages.Count)
+        ' The patient's names in the band, the graphs below it.
+        Assert.True(Marked(pages(0), 0.2, 0.19, 0.4, 0.3))
+        Assert.True(Marked(pages(0), 0.35, 0.45, 0.9, 0.94))
         CloseMainForm()
     End Sub
 
@@ -72,10 +88,12 @@ Public Class PrintTests
         Dim print As galdavio.frmPrint = galdavio.My.MyProject.Forms.frmPrint
         print.Show()
         print.rbOne.Checked = True
-        Dim text As String = PrintedText(Sub() print.btnPrint.PerformClick(), New DialogAnswerer(DialogResult.OK))
-        Assert.Equal(2, text.Count(Function(c) c = vbFormFeed))
-        ' SYS 111 to 140: average 125.5 rounds to 126, minimum 111, maximum 140.
-        Assert.Matches("126\s+111\s+140", text)
+        Dim pages As List(Of Bitmap) = PrintedPages(Sub() print.btnPrint.PerformClick(), New DialogAnswerer(DialogResult.OK))
+        Assert.Equal(2, pages.Count)
+        ' The averages under the band, the last column's title at the table's right end, rows on page 2.
+        Assert.True(Marked(pages(0), 0.1, 0.28, 0.5, 0.37))
+        Assert.True(Marked(pages(0), 0.84, 0.382, 0.9, 0.392))
+        Assert.True(Marked(pages(1), 0.1, 0.4, 0.5, 0.5))
         CloseMainForm()
     End Sub
 End Class
