@@ -31,6 +31,11 @@ Public Class frmCalendar1
         Else
             box.Text = day.ToString("yyyyMMdd")
         End If
-        Me.Hide()
+        ' btnBirth shows the calendar modally; Mono ends ShowDialog only on a DialogResult, not on Hide.
+        If Me.Modal Then
+            Me.DialogResult = DialogResult.OK
+        Else
+            Me.Hide()
+        End If
     End Sub
 End Class

@@ -306,9 +306,9 @@ Partial Public Class frmMain
 
         ' This compares the raw text, so the check holds only when text order matches date order,
         ' such as a fixed-width year-first form. If either bound is empty the range counts as open
-        ' and the graph is shown.
+        ' and the grid is filtered by it.
         If (tbTo2.Text >= tbFrom2.Text Or tbTo2.Text = "" Or tbFrom2.Text = "") Then
-            ShowGraph()
+            SetGrid("")
         Else
             ' The language entry holds "text|caption", split at its first "|". "A|B" shows text
             ' "A" with caption "B". The entry must contain "|", or Substring gets a negative
@@ -319,7 +319,7 @@ Partial Public Class frmMain
             Dim strRight As String = Me.PatientDataSet2.Language.Rows(LanguageBindingSource.Position).Item("Msg_P3Del_Btn_Del").ToString().Substring(intPointPos + 1, intLen - intPointPos - 1)
             MessageBox.Show(strLeft, strRight, MessageBoxButtons.OK, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 
-            ' Clearing From raises this handler again; with From empty it calls ShowGraph.
+            ' Clearing From raises this handler again; with From empty it calls SetGrid.
             tbFrom2.Text = ""
 
             If (tbFrom2.CanFocus = True) Then

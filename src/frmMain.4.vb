@@ -251,9 +251,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub PatientBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Validate and EndEdit push pending control edits into the row, so Update sees them. Fill
-        ' then reloads the table as stored.
+        ' Validate pushes the focused box's edit into the row. Mono's EndEdit reads no box, so the
+        ' boxes that code fills (name list, birth date, sex) are written to the row here. Fill then
+        ' reloads the table as stored.
         Me.Validate()
+        For Each box As TextBox In New TextBox() {ListUserTextBox, txtBirth, txtSex}
+            box.DataBindings("Text").WriteValue()
+        Next
         Me.PatientBindingSource.EndEdit()
         Me.PatientTableAdapter.Update(Me.PatientDataSet1.Patient)
         PatientTableAdapter.Fill(PatientDataSet1.Patient)
@@ -330,6 +334,60 @@ Partial Public Class frmMain
         Catch
 
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Stores the patient being added (PatientState 1) or edited (2) once Msg_P1_Btn_save is
+    ''' answered Yes. A new patient needs a Patient_ID that no other patient has, because the
+    ''' readings are kept under it.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim xMsg As String = ""
+        Dim xTitle As String = ""
+        Dim ID As String = Patient_IDTextBox.Text
+
+        If PatientState = 1 And (ID = "" Or PatientDataSet1.Patient.Select("Patient_ID='" + ID + "'").Length > 0) Then
+            MsgBox(DisplayName("InputError"))
+            Exit Sub
+        End If
+        GetLanguageString("Msg_P1_Btn_save", xMsg, xTitle)
+        If MessageBox.Show(xMsg, xTitle, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
+            PatientBindingNavigatorSaveItem_Click(sender, e)
+            PatientState = 0
+            ChangeState()
+            ' Fill moved to the first row, so the saved patient is made current again.
+            PatientBindingSource.Position = PatientBindingSource.Find("Patient_ID", ID)
+        End If
+    End Sub
+
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        PatientState = 2
+        ChangeState()
+        First_nameTextBox.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the current patient and, as Msg_P1_Btn_Del says, all the patient's readings, once
+    ''' the question is answered Yes (No is the default button).
+    ''' </summary>
+    Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
+        Dim xMsg As String = ""
+        Dim xTitle As String = ""
+
+        GetLanguageString("Msg_P1_Btn_Del", xMsg, xTitle)
+        If MessageBox.Show(xMsg, xTitle, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            Dim MyConnect As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Patient.mdb")
+            Dim MyCmd As New OleDb.OleDbCommand("delete from BP where Patient_ID=?", MyConnect)
+            MyCmd.Parameters.AddWithValue("Patient_ID", Patient_IDTextBox.Text)
+            MyConnect.Open()
+            MyCmd.ExecuteNonQuery()
+            MyConnect.Close()
+            Me.BPTableAdapter.Fill(Me.PatientDataSet1.BP)
+
+            PatientBindingSource.RemoveCurrent()
+            PatientBindingNavigatorSaveItem_Click(sender, e)
+            ChangeState()
+        End If
     End Sub
 
 End Class
