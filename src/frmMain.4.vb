@@ -328,7 +328,8 @@ Partial Public Class frmMain
             PatientState = 1
             ChangeState()
 
-            PatientBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was, so the new row is made current.
+            PatientBindingSource.Position = PatientBindingSource.IndexOf(PatientBindingSource.AddNew())
             ComboBox4.SelectedIndex = 0
             First_nameTextBox.Focus()
         Catch
@@ -346,7 +347,7 @@ Partial Public Class frmMain
         Dim xTitle As String = ""
         Dim ID As String = Patient_IDTextBox.Text
 
-        If PatientState = 1 And (ID = "" Or PatientDataSet1.Patient.Select("Patient_ID='" + ID + "'").Length > 0) Then
+        If PatientState = 1 And (ID = "" Or PatientDataSet1.Patient.Select("Patient_ID='" + ID + "' and ID<>" + PatientBindingSource.Current("ID").ToString).Length > 0) Then
             MsgBox(DisplayName("InputError"))
             Exit Sub
         End If
