@@ -29,13 +29,13 @@ Public Class PatientTests
             TypeInto(main.Patient_IDTextBox, id)
             Using answer As New DialogAnswerer(DialogResult.OK)
                 main.btnSave.PerformClick()
-                Assert.Equal("galdavio|OK", answer.Seen.Single())
+                Assert.Equal("galdavio|OK|Input error", answer.Seen.Single())
             End Using
         Next
         TypeInto(main.Patient_IDTextBox, "P3")
         Using answer As New DialogAnswerer(DialogResult.No)
             main.btnSave.PerformClick()
-            Assert.Equal("Save|Yes|No", answer.Seen.Single())
+            Assert.Equal("Save|Yes|No|Save this patient?", answer.Seen.Single())
         End Using
         Assert.Equal(2, Stored().Count)
         Assert.True(main.btnSave.Enabled)
@@ -82,7 +82,7 @@ Public Class PatientTests
         Dim main As galdavio.frmMain = StartMainForm(SeedTwoPatients("20240301", "20240315"))
         Using answer As New DialogAnswerer(DialogResult.No)
             main.btnDel.PerformClick()
-            Assert.Equal("Delete|Yes|No", answer.Seen.Single())
+            Assert.Equal("Delete|Yes|No|Delete this patient and all the readings?", answer.Seen.Single())
         End Using
         Assert.Equal(2, Stored().Count)
 

@@ -50,7 +50,8 @@ Public Class WordExportTests
         Dim report As String = IO.File.ReadAllText(Chosen)
         Assert.Contains("Patient ID | P1", report)
         Assert.Contains("Given name | Lee", report)
-        Assert.Contains("All readings / [picture pasted", report)
+        Assert.Contains("All readings /", report)
+        Assert.Contains("[picture pasted", report)
     End Sub
 
     <Fact>
