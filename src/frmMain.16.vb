@@ -42,8 +42,10 @@ Partial Public Class frmMain
         If (FShift = False) Then
             Dim i As Integer
 
+            ' Only rows that differ are set: under Mono every set repaints the row, which would
+            ' raise this handler again without end.
             For i = 0 To (BPDataGridView.Rows().Count() - 1)
-                BPDataGridView.Rows(i).Selected = FGridSelected(i)
+                If BPDataGridView.Rows(i).Selected <> FGridSelected(i) Then BPDataGridView.Rows(i).Selected = FGridSelected(i)
             Next i
         End If
     End Sub
