@@ -160,8 +160,7 @@ Public Class GraphTableTableTests
         Dim main As galdavio.frmMain = GraphTableTests.StartWithReadings()
         Using answer As New DialogAnswerer(DialogResult.OK)
             main.btnHelp.PerformClick()
-            ' Mono's message box draws its text itself; its caption is the program's title.
-            Assert.Equal({"galdavio|OK"}, answer.Seen)
+            Assert.Equal({"galdavio|OK|The help file cannot be opened."}, answer.Seen)
         End Using
         CloseMainForm()
     End Sub
