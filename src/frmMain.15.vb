@@ -587,14 +587,26 @@ Partial Public Class frmMain
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Try
-            System.Diagnostics.Process.Start(Application.StartupPath + "\help-" + (LanguageBindingSource.Position + 1).ToString + ".pdf")
+            OpenDocument(IO.Path.Combine(Application.StartupPath, "help-" + (LanguageBindingSource.Position + 1).ToString + ".pdf"))
         Catch
             Try
-                System.Diagnostics.Process.Start(Application.StartupPath + "\help-1.pdf")
+                OpenDocument(IO.Path.Combine(Application.StartupPath, "help-1.pdf"))
             Catch
                 MsgBox(DisplayName("Msg_pdf"))
             End Try
         End Try
+    End Sub
+
+    ' Mono's Process.Start opens no document (it throws for a file that is not executable), so
+    ' there the file goes to the desktop's opener, xdg-open; a missing file throws as on Windows.
+    Private Sub OpenDocument(ByVal file As String)
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            System.Diagnostics.Process.Start(file)
+        ElseIf IO.File.Exists(file) Then
+            System.Diagnostics.Process.Start("xdg-open", """" + file + """")
+        Else
+            Throw New IO.FileNotFoundException(file)
+        End If
     End Sub
 
     Private Sub BPDataGridView_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BPDataGridView.MouseCaptureChanged

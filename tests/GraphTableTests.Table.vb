@@ -155,9 +155,37 @@ Public Class GraphTableTableTests
         Return Shown(main)
     End Function
 
+    ''' <summary>
+    ''' Help hands the help file to the desktop's opener: here an xdg-open first on PATH that
+    ''' writes down its argument.
+    ''' </summary>
     <Fact>
-    Public Sub HelpSaysWhenTheHelpFileCannotBeOpened()
+    Public Sub HelpHandsTheHelpFileToTheOpener()
         Dim main As galdavio.frmMain = GraphTableTests.StartWithReadings()
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "galdavio-opener")).FullName
+        Dim handed As String = IO.Path.Combine(folder, "handed.txt")
+        IO.File.Delete(handed)
+        IO.File.WriteAllText(IO.Path.Combine(folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & handed & """" & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(folder, "xdg-open")).WaitForExit()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & path)
+        Try
+            main.btnHelp.PerformClick()
+            For i As Integer = 1 To 100
+                If IO.File.Exists(handed) AndAlso IO.File.ReadAllText(handed).EndsWith(vbLf) Then Exit For
+                Threading.Thread.Sleep(50)
+            Next
+            Assert.Equal(IO.Path.Combine(Application.StartupPath, "help-1.pdf") & vbLf, IO.File.ReadAllText(handed))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+        CloseMainForm()
+    End Sub
+
+    <Fact>
+    Public Sub HelpSaysWhenThereIsNoHelpFile()
+        Dim main As galdavio.frmMain = GraphTableTests.StartWithReadings()
+        IO.File.Delete(IO.Path.Combine(Application.StartupPath, "help-1.pdf"))
         Using answer As New DialogAnswerer(DialogResult.OK)
             main.btnHelp.PerformClick()
             Assert.Equal({"galdavio|OK|The help file cannot be opened."}, answer.Seen)
