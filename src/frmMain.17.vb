@@ -171,6 +171,7 @@ Partial Public Class frmMain
             Dim bmp As New Bitmap(Panel4.Width, Panel4.Height)
             Dim rect As New Rectangle(0, 0, Panel4.Width, Panel4.Height)
             Panel4.DrawToBitmap(bmp, rect)
+            DrawChildrenToBitmap(Panel4, bmp, Point.Empty)
 
             Dim PB As New PictureBox
 

@@ -155,7 +155,6 @@ Partial Public Class frmMain
                 re = PrintPreviewDialog1.ShowDialog
                 ' Only an OK from the preview sends the document to the printer.
                 If re = DialogResult.OK Then
-                    PrintPreviewDialog1.Close()
                     ' Mono's preview leaves its own controller on the document; print through one that prints the pages as previewed.
                     If Type.GetType("Mono.Runtime") IsNot Nothing Then PrintDocument1.PrintController = New PageImagePrintController()
                     PrintDocument1.Print()
@@ -176,7 +175,6 @@ Partial Public Class frmMain
                 Dim re As DialogResult
                 re = PrintPreviewDialog1.ShowDialog
                 If re = DialogResult.OK Then
-                    PrintPreviewDialog1.Close()
                     If Type.GetType("Mono.Runtime") IsNot Nothing Then PrintDocument1.PrintController = New PageImagePrintController()
                     PrintDocument1.Print()
                 Else

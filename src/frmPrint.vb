@@ -75,7 +75,6 @@ Public Class frmPrint
             iDIA = Math.Round(iDIA / (foundRows.GetUpperBound(0) + 1), MidpointRounding.AwayFromZero)
             iPulse = Math.Round(iPulse / (foundRows.GetUpperBound(0) + 1), MidpointRounding.AwayFromZero)
             If frmMain.PrintPreviewDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                frmMain.PrintPreviewDialog1.Close()
                 If Type.GetType("Mono.Runtime") IsNot Nothing Then frmMain.PrintDocument1.PrintController = New frmMain.PageImagePrintController()
                 frmMain.PrintDocument1.Print()
             End If

@@ -57,15 +57,17 @@ Public Class PrintTests
     End Function
 
     <Fact>
-    Public Sub PatientPageIsPreviewedAndPrintedOnOnePage()
+    Public Sub PatientPageIsPreviewedAndPrintedOnOnePageEachTime()
         Dim main As galdavio.frmMain = StartWithReadings(2)
-        Dim answer As New DialogAnswerer(DialogResult.OK)
-        Dim pages As List(Of Bitmap) = PrintedPages(Sub() main.btnPrint.PerformClick(), answer)
-        Assert.Equal(2, answer.Seen.Count)
-        Assert.Equal(1, pages.Count)
-        ' Landscape: the date at the header's right end, the patient panel's fields below it.
-        Assert.True(Marked(pages(0), 0.85, 0.12, 0.95, 0.19))
-        Assert.True(Marked(pages(0), 0.1, 0.25, 0.9, 0.9))
+        For Each time As Integer In {1, 2}
+            Dim answer As New DialogAnswerer(DialogResult.OK)
+            Dim pages As List(Of Bitmap) = PrintedPages(Sub() main.btnPrint.PerformClick(), answer)
+            Assert.Equal(2, answer.Seen.Count)
+            Assert.Equal(1, pages.Count)
+            ' Landscape: the date at the header's right end, the patient panel's fields below it.
+            Assert.True(Marked(pages(0), 0.85, 0.12, 0.95, 0.19))
+            Assert.True(Marked(pages(0), 0.1, 0.25, 0.9, 0.9))
+        Next
         CloseMainForm()
     End Sub
 
@@ -82,8 +84,9 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub ReadingsArePrintedWithTheirAveragesOverTwoPages()
+    Public Sub ReadingsArePrintedWithTheirAveragesOverTwoPagesAfterAnotherPrint()
         Dim main As galdavio.frmMain = StartWithReadings(30)
+        Assert.Single(PrintedPages(Sub() main.btnPrint.PerformClick(), New DialogAnswerer(DialogResult.OK)))
         main.btnTable.PerformClick()
         Dim print As galdavio.frmPrint = galdavio.My.MyProject.Forms.frmPrint
         print.Show()
