@@ -18,4 +18,11 @@ Public Class SplashScreen1
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Name = "SplashScreen1"
     End Sub
+
+    ' frmMain's Load shows the splash and then sleeps, so no message comes to paint it: it is
+    ' shown and painted at once, by handling its messages when it shows.
+    Protected Overrides Sub OnShown(ByVal e As System.EventArgs)
+        MyBase.OnShown(e)
+        Application.DoEvents()
+    End Sub
 End Class

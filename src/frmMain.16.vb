@@ -105,7 +105,7 @@ Partial Public Class frmMain
             ' the first matching row.
             PatTemp = Me.PatientDataSet1.Patient.Select("ListUser like '%" + txtSearch.Text + "%' or Patient_ID like '%" + txtSearch.Text + "%'", "")
             If (PatTemp.GetUpperBound(0) >= 0) Then
-                i = PatientBindingSource.Find("ListUser", PatTemp(0)("ListUser").ToString())
+                i = PatientBindingSource.Find("ID", PatTemp(0)("ID"))
                 PatientBindingSource.Position = i
             End If
         Catch ex As Exception
@@ -291,6 +291,9 @@ Partial Public Class frmMain
         ' The state must be reset before ChangeState so the buttons return to browse mode.
         PatientState = 0
         PatientBindingSource.CancelEdit()
+        ' Under Mono the bound boxes write straight into the row: its changes are put back and shown.
+        PatientDataSet1.Patient.RejectChanges()
+        PatientBindingSource.ResetBindings(False)
         PatientDataGridView.Refresh()
         ChangeState()
         ' Clearing the search re-runs it, which matches every patient and moves to the first row.

@@ -65,16 +65,25 @@ Public Class PatientTests
     End Sub
 
     <Fact>
-    Public Sub ACancelledEditLeavesThePatientAsItWas()
+    Public Sub ACancelledEditLeavesThePatientAsItWasWhenAnotherIsSaved()
         Dim main As galdavio.frmMain = StartMainForm(SeedTwoPatients())
+        main.PatientBindingSource.Position = 1
         main.btnEdit.PerformClick()
         TypeInto(main.First_nameTextBox, "Zed")
+        TypeInto(main.AddrTextBox, "9 Low Road")
         main.btnCancel.PerformClick()
 
-        Assert.Equal("Ann", main.First_nameTextBox.Text)
+        Assert.Equal({"Bo", ""}, {main.First_nameTextBox.Text, main.AddrTextBox.Text})
         Assert.True(main.btnEdit.Enabled)
         Assert.False(main.btnSave.Enabled)
-        Assert.Equal("Ann", Stored().Single(Function(p) p.Patient_ID = "P1").First_name)
+        main.PatientBindingSource.Position = 0
+        main.btnEdit.PerformClick()
+        TypeInto(main.Last_nameTextBox, "Park")
+        Using answer As New DialogAnswerer(DialogResult.Yes)
+            main.btnSave.PerformClick()
+        End Using
+        Dim bo As galdavio.PatientDataSet1.PatientRow = Stored().Single(Function(p) p.Patient_ID = "P2")
+        Assert.Equal({"Bo", ""}, {bo.First_name, bo("Addr").ToString()})
     End Sub
 
     <Fact>
@@ -110,6 +119,14 @@ Public Class PatientTests
         Assert.Equal("P2", main.Patient_IDTextBox.Text)
         main.txtSearch.Text = "P1"
         Assert.Equal("P1", main.Patient_IDTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SearchByIDShowsThatPatientAndNotANamesake()
+        Dim main As galdavio.frmMain = StartMainForm(SeedTwoPatients())
+        AddPatient(main, "Ann", "Lee", "P3")
+        main.txtSearch.Text = "P3"
+        Assert.Equal("P3", main.Patient_IDTextBox.Text)
     End Sub
 
     <Fact>
