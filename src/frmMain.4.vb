@@ -270,6 +270,12 @@ Partial Public Class frmMain
         Sleep(2000)
         SplashScreen1.Close()
         Me.Show()
+        ' Mono's preview has a Print button that does nothing: it ends the preview with OK, which prints.
+        ' Mono keeps that OK for the preview's next showing, where closing it would print, so each showing starts with none.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            AddHandler PrintPreviewDialog1.Controls.OfType(Of ToolBar)().First().ButtonClick, Sub(bar, click) If click.Button Is bar.Buttons(0) Then PrintPreviewDialog1.DialogResult = DialogResult.OK
+            AddHandler PrintPreviewDialog1.VisibleChanged, Sub() If PrintPreviewDialog1.Visible Then PrintPreviewDialog1.DialogResult = DialogResult.None
+        End If
 
         ' Tables are filled before the lookups below. The caption needs Language rows and SBPWhere
         ' needs Patient rows.

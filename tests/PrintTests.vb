@@ -19,24 +19,66 @@ Public Class PrintTests
         Return StartMainForm(keepDatabase:=True)
     End Function
 
-    ''' <summary>Runs a print job, answering the print dialog and the preview with OK; returns
-    ''' the printed PDF's pages as images at 50 dpi (under Mono the pages are printed as images).</summary>
-    Private Function PrintedPages(ByVal job As Action, ByVal answer As DialogAnswerer) As List(Of Bitmap)
+    ''' <summary>
+    ''' Answers the print dialog and the preview through their buttons, as a user does: the
+    ''' print dialog's OK button, then, once the preview has drawn its pages, its Print button
+    ''' (the first of its tool bar). A preview still open after its Print button is noted and
+    ''' closed.
+    ''' </summary>
+    Private Class ButtonAnswerer
+        Implements IDisposable
+        Private WithEvents Timer As New Timer() With {.Interval = 100}
+        Private Pressed As Form
+        Public PrintButtonIgnored As Boolean
+
+        Public Sub New()
+            Timer.Start()
+        End Sub
+
+        Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Button)
+            Return parent.Controls.OfType(Of Button)().Concat(parent.Controls.Cast(Of Control)().SelectMany(AddressOf Buttons))
+        End Function
+
+        Private Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer.Tick
+            If Pressed IsNot Nothing AndAlso Not Pressed.Visible Then Pressed = Nothing
+            For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If Not (form.Modal AndAlso form.Visible) Then Continue For
+                If form Is Pressed Then
+                    PrintButtonIgnored = True
+                    form.DialogResult = DialogResult.Cancel
+                ElseIf TypeOf form Is PrintPreviewDialog Then
+                    form.Refresh()
+                    Dim bar As ToolBar = form.Controls.OfType(Of ToolBar)().First()
+                    GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
+                    Pressed = form
+                Else
+                    Buttons(form).First(Function(b) b.Text = "OK").PerformClick()
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Timer.Stop()
+            Timer.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>Runs a print job, answering the dialogs through their buttons; returns the pages
+    ''' of the one PDF printed, as images at 50 dpi (under Mono the pages are printed as images).</summary>
+    Private Function PrintedPages(ByVal job As Action) As List(Of Bitmap)
         IO.Directory.CreateDirectory(PdfFolder)
         Dim before As New HashSet(Of String)(IO.Directory.GetFiles(PdfFolder, "*.pdf"))
+        Dim answer As New ButtonAnswerer()
         job()
         answer.Dispose()
-        Dim printed As String = Nothing
-        Dim size As Long = -1
+        Assert.False(answer.PrintButtonIgnored)
+        ' Each job sent has been written once the queue is empty.
         For tries As Integer = 1 To 120
             Threading.Thread.Sleep(500)
-            printed = IO.Directory.GetFiles(PdfFolder, "*.pdf").FirstOrDefault(Function(f) Not before.Contains(f))
-            If printed IsNot Nothing Then
-                If New IO.FileInfo(printed).Length = size AndAlso size > 0 Then Exit For
-                size = New IO.FileInfo(printed).Length
-            End If
+            Dim queue As Process = Process.Start(New ProcessStartInfo("lpstat", "-o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            If queue.StandardOutput.ReadToEnd().Trim() = "" Then Exit For
         Next
-        Assert.NotNull(printed)
+        Dim printed As String = Assert.Single(IO.Directory.GetFiles(PdfFolder, "*.pdf").Where(Function(f) Not before.Contains(f)))
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "galdavio-print-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         Process.Start("pdftoppm", "-r 50 -png """ & printed & """ """ & IO.Path.Combine(folder, "page") & """").WaitForExit()
@@ -60,9 +102,7 @@ Public Class PrintTests
     Public Sub PatientPageIsPreviewedAndPrintedOnOnePageEachTime()
         Dim main As galdavio.frmMain = StartWithReadings(2)
         For Each time As Integer In {1, 2}
-            Dim answer As New DialogAnswerer(DialogResult.OK)
-            Dim pages As List(Of Bitmap) = PrintedPages(Sub() main.btnPrint.PerformClick(), answer)
-            Assert.Equal(2, answer.Seen.Count)
+            Dim pages As List(Of Bitmap) = PrintedPages(Sub() main.btnPrint.PerformClick())
             Assert.Equal(1, pages.Count)
             ' Landscape: the date at the header's right end, the patient panel's fields below it.
             Assert.True(Marked(pages(0), 0.85, 0.12, 0.95, 0.19))
@@ -75,7 +115,7 @@ Public Class PrintTests
     Public Sub GraphPageIsPrintedWithThePatientBand()
         Dim main As galdavio.frmMain = StartWithReadings(2)
         main.btnGraph.PerformClick()
-        Dim pages As List(Of Bitmap) = PrintedPages(Sub() main.btnPrint.PerformClick(), New DialogAnswerer(DialogResult.OK))
+        Dim pages As List(Of Bitmap) = PrintedPages(Sub() main.btnPrint.PerformClick())
         Assert.Equal(1, pages.Count)
         ' The patient's names in the band, the graphs below it.
         Assert.True(Marked(pages(0), 0.2, 0.19, 0.4, 0.3))
@@ -86,12 +126,12 @@ Public Class PrintTests
     <Fact>
     Public Sub ReadingsArePrintedWithTheirAveragesOverTwoPagesAfterAnotherPrint()
         Dim main As galdavio.frmMain = StartWithReadings(30)
-        Assert.Single(PrintedPages(Sub() main.btnPrint.PerformClick(), New DialogAnswerer(DialogResult.OK)))
+        Assert.Single(PrintedPages(Sub() main.btnPrint.PerformClick()))
         main.btnTable.PerformClick()
         Dim print As galdavio.frmPrint = galdavio.My.MyProject.Forms.frmPrint
         print.Show()
         print.rbOne.Checked = True
-        Dim pages As List(Of Bitmap) = PrintedPages(Sub() print.btnPrint.PerformClick(), New DialogAnswerer(DialogResult.OK))
+        Dim pages As List(Of Bitmap) = PrintedPages(Sub() print.btnPrint.PerformClick())
         Assert.Equal(2, pages.Count)
         ' The averages under the band, the last column's title at the table's right end, rows on page 2.
         Assert.True(Marked(pages(0), 0.1, 0.28, 0.5, 0.37))
