@@ -271,10 +271,16 @@ Partial Public Class frmMain
         SplashScreen1.Close()
         Me.Show()
         ' Mono's preview has a Print button that does nothing: it ends the preview with OK, which prints.
-        ' Mono keeps that OK for the preview's next showing, where closing it would print, so each showing starts with none.
+        ' Each showing of the preview starts with no result (Mono keeps the last OK, and closing would
+        ' print) and with a controller of its own (Mono's print dialog leaves a printing one on the
+        ' document, and Mono's preview prints through it instead of showing the pages).
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
             AddHandler PrintPreviewDialog1.Controls.OfType(Of ToolBar)().First().ButtonClick, Sub(bar, click) If click.Button Is bar.Buttons(0) Then PrintPreviewDialog1.DialogResult = DialogResult.OK
-            AddHandler PrintPreviewDialog1.VisibleChanged, Sub() If PrintPreviewDialog1.Visible Then PrintPreviewDialog1.DialogResult = DialogResult.None
+            AddHandler PrintPreviewDialog1.VisibleChanged, Sub()
+                                                               If Not PrintPreviewDialog1.Visible Then Return
+                                                               PrintPreviewDialog1.DialogResult = DialogResult.None
+                                                               PrintDocument1.PrintController = New PageImagePrintController()
+                                                           End Sub
         End If
 
         ' Tables are filled before the lookups below. The caption needs Language rows and SBPWhere

@@ -151,8 +151,6 @@ Partial Public Class frmMain
                 ' ComboBox4 is enabled only while the preview is open and is disabled again once
                 ' it closes.
                 ComboBox4.Enabled = True
-                ' Mono's print dialog leaves a printing controller on the document, and Mono's preview prints through it instead of showing the pages.
-                If Type.GetType("Mono.Runtime") IsNot Nothing Then PrintDocument1.PrintController = New PageImagePrintController()
                 Dim re As DialogResult
                 re = PrintPreviewDialog1.ShowDialog
                 ' Only an OK from the preview sends the document to the printer.
@@ -174,7 +172,6 @@ Partial Public Class frmMain
                 PrintPreviewDialog1.Top = Me.Top
                 PrintPreviewDialog1.Left = Me.Left
                 PrintDocument1.DefaultPageSettings.Landscape = True
-                If Type.GetType("Mono.Runtime") IsNot Nothing Then PrintDocument1.PrintController = New PageImagePrintController()
                 Dim re As DialogResult
                 re = PrintPreviewDialog1.ShowDialog
                 If re = DialogResult.OK Then

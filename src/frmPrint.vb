@@ -74,7 +74,6 @@ Public Class frmPrint
             iSYS = Math.Round(iSYS / (foundRows.GetUpperBound(0) + 1), MidpointRounding.AwayFromZero)
             iDIA = Math.Round(iDIA / (foundRows.GetUpperBound(0) + 1), MidpointRounding.AwayFromZero)
             iPulse = Math.Round(iPulse / (foundRows.GetUpperBound(0) + 1), MidpointRounding.AwayFromZero)
-            If Type.GetType("Mono.Runtime") IsNot Nothing Then frmMain.PrintDocument1.PrintController = New frmMain.PageImagePrintController()
             If frmMain.PrintPreviewDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 If Type.GetType("Mono.Runtime") IsNot Nothing Then frmMain.PrintDocument1.PrintController = New frmMain.PageImagePrintController()
                 frmMain.PrintDocument1.Print()
