@@ -110,6 +110,8 @@ Public Class WebChart
             Dim intMargin As Integer
             ' Example: a 240 px height with 3 columns gives 60 px per row and a strMargin of 30.
             intMargin = 繪圖區_高度 / (CDbl(strCols) + 1)
+            ' Each data row sits one bar thickness above the row before it.
+            intColumn = 10
             Dim strMargin As Integer
             strMargin = intMargin / 2
 
@@ -1232,14 +1234,18 @@ Public Class WebChart
                 Dim intColumn As Integer
                 Dim colValue As Single
                 ' Only row 0 is read. Each slice's share is its value divided by the row total.
-                For intColumn = 0 To .Columns.Count - 1
-                    colValue = Val(dataSource.Rows(0)(intColumn))
-                    Total = Total + colValue
-                Next
-                For intColumn = 0 To .Columns.Count - 1
-                    colValue = Val(dataSource.Rows(0)(intColumn))
-                    PieValues.Add(New PieValue(.Columns(intColumn).Caption, colValue, colValue / Total))
-                Next
+                If .Rows.Count > 0 Then
+                    For intColumn = 0 To .Columns.Count - 1
+                        colValue = Val(dataSource.Rows(0)(intColumn))
+                        Total = Total + colValue
+                    Next
+                    For intColumn = 0 To .Columns.Count - 1
+                        colValue = Val(dataSource.Rows(0)(intColumn))
+                        If Total > 0 Then
+                            PieValues.Add(New PieValue(.Columns(intColumn).Caption, colValue, colValue / Total))
+                        End If
+                    Next
+                End If
             End With
 
             Dim I As Integer = 0
