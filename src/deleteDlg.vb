@@ -72,7 +72,7 @@ Public Class deleteDlg
                 Me.Close()
             End If
             If rbFrom.Checked And cboFrom.SelectedIndex >= 0 Then
-                If CInt(cboTo.Text) >= CInt(cboFrom.Text) And IsNumeric(cboTo.Text) And IsNumeric(cboFrom.Text) Then
+                If IsNumeric(cboTo.Text) AndAlso IsNumeric(cboFrom.Text) AndAlso CInt(cboTo.Text) >= CInt(cboFrom.Text) Then
                     ' One step for the start plus one per ID appended in the loop; from 3 to 7
                     ' sets 6.
                     frmProgress.ProgressBar1.Maximum = CDbl(cboTo.Text) - CDbl(cboFrom.Text) + 2

@@ -23,7 +23,7 @@ Public Class frmPrint
                 foundRows = frmMain.PatientDataSet1.BP.Select(frmMain.BPBindingSource.Filter, "DATE,TIME")
             End If
             If rbFrom.Checked = True Then
-                If CInt(cboTo.Text) >= CInt(cboFrom.Text) Then
+                If IsNumeric(cboTo.Text) AndAlso IsNumeric(cboFrom.Text) AndAlso CInt(cboTo.Text) >= CInt(cboFrom.Text) Then
                     Dim st As String = "'" & frmMain.BPDataGridView.Rows(cboFrom.Text - 1).Cells("ID").Value.ToString & "'"
                     Dim i As Integer
                     ' Row index From-1 is taken first, then indices From through To-1, so From 3

@@ -58,7 +58,7 @@ Public Class frmTranDOC
             If rbFrom.Checked Then
                 ' The combo text is a 1-based grid row number. The range is rejected when "to" is
                 ' less than "from"; equal values export a single row.
-                If CType(cboTo.Text, Integer) >= CType(cboFrom.Text, Integer) Then
+                If IsNumeric(cboTo.Text) AndAlso IsNumeric(cboFrom.Text) AndAlso CType(cboTo.Text, Integer) >= CType(cboFrom.Text, Integer) Then
                     Dim tHHID As String
                     Dim i2 As Integer
                     ' Worked example: from 3 to 5 reads grid rows 2, 3 and 4 (zero-based). The
