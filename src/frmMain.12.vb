@@ -344,6 +344,7 @@ Partial Public Class frmMain
                     txtlast1.Text = FFoundrowCount1.ToString
                 Else
                     txtlast1.Text = (Val(txtfirst1.Text) + 119).ToString
+                    btnNext20.Enabled = True
                 End If
                 Call btnGraph2_Click(btnGraph2, e) 'rdoTrendを検索するため
             End If
