@@ -55,6 +55,7 @@ Partial Public Class frmMain
         legendtext = DisplayName("Morning") & "," & DisplayName("Evening")
 
         Dim row2 As DataRow
+        Try
         connection.Open()
         Dim qrystr As String
 
@@ -116,6 +117,7 @@ Partial Public Class frmMain
             If FFoundrowCount1 > Val(txtlast1.Text) Then
                 btnNext20.Enabled = True
             Else
+                txtlast1.Text = FFoundrowCount1
                 btnNext20.Enabled = False
             End If
         End If
@@ -278,7 +280,9 @@ Partial Public Class frmMain
         line2.ShowImage(Me.PictureBox3.Image)
         ' The pulse chart stays hidden until its image has been drawn.
         Me.PictureBox3.Visible = True
+        Finally
         connection.Close()
+        End Try
 
     End Sub
 

@@ -58,6 +58,7 @@ Partial Public Class frmMain
         PictureBox3.Visible = False
         rdoCompare.Visible = True
         V2 = DisplayName("Morning") + "," + DisplayName("Evening")
+        Try
         Conn.Open()
         V1 = "SELECT [YEAR]&WEEK as YW, AVG(SYS) AS avgSYS, AVG(DIA) AS avgDIA,AVG(PULSE) AS avgPULSE FROM(BP) where " + FFilter + " GROUP BY [YEAR]&WEEK order by [YEAR]&WEEK"
         DA = New OleDbDataAdapter(V1, Conn)
@@ -94,6 +95,7 @@ Partial Public Class frmMain
             End If
         Else
             If FFoundrowCount1 > Val(txtlast1.Text) Then btnNext20.Enabled = True Else btnNext20.Enabled = False
+            If FFoundrowCount1 < Val(txtlast1.Text) Then txtlast1.Text = FFoundrowCount1
         End If
 
         DT3 = DT.Clone
@@ -202,7 +204,9 @@ Partial Public Class frmMain
         GAVGPulse.LineWidth = 5
         GAVGPulse.ShowImage(PictureBox3.Image)
         PictureBox3.Visible = True
+        Finally
         Conn.Close()
+        End Try
     End Sub
 
     Public Sub ShowAVGYEAR()
@@ -433,6 +437,7 @@ Partial Public Class frmMain
             End If
         Else
             If FFoundrowCount1 > Val(txtlast1.Text) Then btnNext20.Enabled = True Else btnNext20.Enabled = False
+            If FFoundrowCount1 < Val(txtlast1.Text) Then txtlast1.Text = FFoundrowCount1
         End If
 
         DTSYS = New DataTable

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The trend graph of the graph page (btnGraph2) for a patient with a morning (07:30) and an
 ''' evening (19:30) reading every third day of 2023 and 2024: 488 readings, 244 days, where day i
-''' reads 110 + i Mod 30 systolic in the morning and 20 more in the evening.
+''' reads 110 + i Mod 30 systolic in the morning and 20 more in the evening; and a second patient
+''' with a reading of 100 + i Mod 40 systolic each morning of the first 150 days of 2025.
 ''' </summary>
 Public Class GraphTrendTests
     <Fact>
@@ -40,6 +41,13 @@ Public Class GraphTrendTests
         Next
         Assert.Equal({"1", "120"}, {main.txtfirst1.Text, main.txtlast1.Text})
         Assert.False(main.btnLast20.Enabled)
+        ' The page 121 to 240 is kept for the next patient, whose 150 readings end it at 150.
+        main.btnNext20.PerformClick()
+        main.btnPatient.PerformClick()
+        main.PatientDataGridView.CurrentCell = main.PatientDataGridView.Rows(1).Cells(0)
+        main.btnGraph.PerformClick()
+        Assert.Equal({"121", "150"}, {main.txtfirst1.Text, main.txtlast1.Text})
+        Assert.Equal(Drawing.Color.Black.ToArgb(), PointColor(main.PictureBox1, 1, 30, 100, 200).ToArgb())
         CloseMainForm()
     End Sub
 
@@ -82,6 +90,7 @@ Public Class GraphTrendTests
         FreshDatabase()
         Dim data As New galdavio.PatientDataSet1()
         data.Patient.Rows.Add(Nothing, "Ann.Lee", "P1", "Ann", "Lee")
+        data.Patient.Rows.Add(Nothing, "Bo.Kim", "P2", "Bo", "Kim")
         Call New galdavio.PatientDataSet1TableAdapters.PatientTableAdapter().Update(data.Patient)
         Dim day As Date = #1/1/2023#
         Dim i As Integer = 0
@@ -91,13 +100,16 @@ Public Class GraphTrendTests
             day = day.AddDays(3)
             i += 1
         Loop
+        For i = 0 To 149
+            AddReading(data, #1/1/2025#.AddDays(i), "0800", 100 + i Mod 40, 70, 60, "P2")
+        Next
         Call New galdavio.PatientDataSet1TableAdapters.BPTableAdapter().Update(data.BP)
         Return StartMainForm(keepDatabase:=True)
     End Function
 
-    Private Shared Sub AddReading(ByVal data As galdavio.PatientDataSet1, ByVal day As Date, ByVal time As String, ByVal sys As Integer, ByVal dia As Integer, ByVal pulse As Integer)
+    Private Shared Sub AddReading(ByVal data As galdavio.PatientDataSet1, ByVal day As Date, ByVal time As String, ByVal sys As Integer, ByVal dia As Integer, ByVal pulse As Integer, Optional ByVal patient As String = "P1")
         Dim row As galdavio.PatientDataSet1.BPRow = data.BP.NewBPRow()
-        row.Patient_ID = "P1"
+        row.Patient_ID = patient
         row._DATE = day.ToString("yyyyMMdd")
         row.TIME = time
         row.SYS = sys
