@@ -134,7 +134,7 @@ Partial Public Class frmMain
                 Dim strLeft As String = sender.Text.Substring(0, iPointPos)
                 Dim strRight As String = sender.Text.Substring(iPointPos + 1, iLen - iPointPos - 1)
 
-                If ((strLeft.Length >= 3) And (sender.SelectionStart < iPointPos)) Then
+                If ((strLeft.Length >= 3) And (sender.SelectionStart <= iPointPos)) Then
                     e.KeyChar = ChrW(0)
                 End If
 
