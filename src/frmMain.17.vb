@@ -9,6 +9,7 @@ Partial Public Class frmMain
 
 
     Private Sub btnP2Doc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnP2Doc.Click
+        Dim x As Object = Nothing
         Try
             ' A negative position means no patient row is current, and every patient lookup below
             ' indexes by this position.
@@ -16,11 +17,10 @@ Partial Public Class frmMain
 
             ' Word is late-bound through COM, so it must be installed but no interop reference is
             ' needed.
-            Dim x = CreateObject("Word.Application")
+            x = CreateObject("Word.Application")
 
-            ' The default name follows yyyyMMdd_hhmmss.docx; hh is a 12-hour clock with no AM/PM
-            ' marker.
-            SaveFileDialog1.FileName = Now.ToString("yyyyMMdd") & "_" & Now.ToString("hhmmss") & ".docx"
+            ' The default name follows yyyyMMdd_HHmmss.docx, on the 24-hour clock.
+            SaveFileDialog1.FileName = Now.ToString("yyyyMMdd") & "_" & Now.ToString("HHmmss") & ".docx"
             If SaveFileDialog1.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
 
 
@@ -186,6 +186,8 @@ Partial Public Class frmMain
             bmp = New Bitmap(PB.Width, PB.Height)
             rect = New Rectangle(0, 0, PB.Width, PB.Height)
             PB.DrawToBitmap(bmp, rect)
+            PB.Image.Dispose()
+            PB.Dispose()
 
             ' Graph 3 adds its own first-to-last range; graph 1 does so only while the next-data
             ' panel is shown.
@@ -214,6 +216,7 @@ Partial Public Class frmMain
             frmProgress.ProgressBar1.Increment(1)
             frmProgress.Refresh()
             Clipboard.Clear()
+            bmp.Dispose()
             ' One is a single line style.
             t.Borders.InsideLineStyle = 1
             t.Borders.OutsideLineStyle = 1
@@ -231,7 +234,11 @@ Partial Public Class frmMain
             d = Nothing
             x = Nothing
             frmProgress.Close()
-        Catch
+        Catch ex As Exception
+            frmProgress.Close()
+            MessageBox.Show(ex.Message)
+        Finally
+            If x IsNot Nothing Then x.Quit(False)
         End Try
 
     End Sub

@@ -14,7 +14,7 @@ Namespace Word
         Public Property ActiveDocument As Document
         Public Property Selection As New Selection()
 
-        Public Sub Quit()
+        Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing)
             Documents.Items.Clear()
             ActiveDocument = Nothing
         End Sub
