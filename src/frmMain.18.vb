@@ -192,7 +192,7 @@ Partial Public Class frmMain
                 ' All rows are unflagged and the nine min/max/average labels are set back to 0.
                 FGridSelected(i) = False
             Next
-            BPDataGridView.SelectAll()
+            BPDataGridView.ClearSelection()
             labSYSmin2.Text = 0
             labSYSmax2.Text = 0
             labSYSaver2.Text = 0
@@ -290,13 +290,16 @@ Partial Public Class frmMain
         MyCmd = New OleDb.OleDbCommand
 
         MyConnect.Open()
-        MyCmd.Connection = MyConnect
-        ' xWhere is appended as written after the table name. It must be empty or begin with
-        ' WHERE, and an empty string deletes every BP row.
-        MyCmd.CommandText = "delete from BP " & xWhere
-        MyCmd.ExecuteNonQuery()
-
-        MyConnect.Close()
+        Try
+            MyCmd.Connection = MyConnect
+            ' xWhere is appended as written after the table name. It must be empty or begin with
+            ' WHERE, and an empty string deletes every BP row.
+            MyCmd.CommandText = "delete from BP " & xWhere
+            MyCmd.ExecuteNonQuery()
+        Finally
+            MyConnect.Close()
+            MyCmd.Dispose()
+        End Try
 
         ' The BP table is refilled so the grid shows the rows as they are after the delete.
         Me.BPTableAdapter.Fill(Me.PatientDataSet1.BP)

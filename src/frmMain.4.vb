@@ -393,8 +393,11 @@ Partial Public Class frmMain
             Dim MyCmd As New OleDb.OleDbCommand("delete from BP where Patient_ID=?", MyConnect)
             MyCmd.Parameters.AddWithValue("Patient_ID", Patient_IDTextBox.Text)
             MyConnect.Open()
-            MyCmd.ExecuteNonQuery()
-            MyConnect.Close()
+            Try
+                MyCmd.ExecuteNonQuery()
+            Finally
+                MyConnect.Close()
+            End Try
             Me.BPTableAdapter.Fill(Me.PatientDataSet1.BP)
 
             PatientBindingSource.RemoveCurrent()
