@@ -91,10 +91,16 @@ Partial Public Class frmMain
             ' the rest.
             DetailDataBuffer(0) = MyDeviceInterfaceDetailData.cbSize
 
-            Result = SetupDiGetDeviceInterfaceDetail(DeviceInfoSet,
+            Dim gchDetail As GCHandle = GCHandle.Alloc(DetailDataBuffer, GCHandleType.Pinned)
+            Try
+                Result = SetupDiGetDeviceInterfaceDetail(DeviceInfoSet,
                            MyDeviceInterfaceData, VarPtr(DetailDataBuffer), DetailData, Needed, 0)
+            Finally
+                gchDetail.Free()
+            End Try
             ' A failed detail call ends the search with iii still False.
             If Result = 0 Then
+                Result = SetupDiDestroyDeviceInfoList(DeviceInfoSet)
                 Exit Do
             End If
             ' The first 4 bytes hold cbSize, so the device path starts at offset 4. It is decoded
@@ -154,6 +160,8 @@ Partial Public Class frmMain
                     HIDOverlapped.OffsetHigh = 0
                     HIDOverlapped.hEvent = EventObject
                 End If
+            Else
+                Result = SetupDiDestroyDeviceInfoList(DeviceInfoSet)
             End If
             Exit Do
         Loop
