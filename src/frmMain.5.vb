@@ -3,12 +3,12 @@ Partial Public Class frmMain
 
     Private Sub btnDoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDoc.Click
 
-        Dim oDoc, oCell, rngCell As Object
+        Dim oDoc, oCell, rngCell, oWord As Object
 
         Try
 
             ' Start Word
-            Dim oWord As Object = CreateObject("Word.Application")
+            oWord = CreateObject("Word.Application")
             ' Word is started before the record check, so every early exit below must call Quit or
             ' a hidden Word process stays running.
             If PatientBindingSource.Position < 0 Then
@@ -17,7 +17,7 @@ Partial Public Class frmMain
 
             End If
 
-            SaveFileDialog1.FileName = Date.Now.ToString("yyyyMMdd") & "_" & Date.Now.ToString("hhmmss") & ".docx"
+            SaveFileDialog1.FileName = Date.Now.ToString("yyyyMMdd") & "_" & Date.Now.ToString("HHmmss") & ".docx"
 
 
             ' Cancelling the dialog ends the export, so Word is closed here too.
@@ -207,8 +207,18 @@ Partial Public Class frmMain
             frmProgress.Close()
 
 
-        Catch
-
+        Catch ex As Exception
+            ' Close the hidden Word instance without saving, then report the error.
+            If oWord IsNot Nothing Then
+                Try
+                    oWord.Quit(SaveChanges:=0)
+                Catch
+                End Try
+                oDoc = Nothing
+                oWord = Nothing
+            End If
+            frmProgress.Close()
+            MessageBox.Show(ex.Message)
 
         End Try
 

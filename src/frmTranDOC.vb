@@ -86,8 +86,8 @@ Public Class frmTranDOC
                     Exit Sub
                 End If
             End If
-            ' This only suggests a file name. "hh" is the 12-hour hour.
-            frmMain.SaveFileDialog1.FileName = DateTime.Now.ToString("yyyyMMdd") & "_" & DateTime.Now.ToString("hhmmss") & ".docx"
+            ' This only suggests a file name. "HH" is the 24-hour hour.
+            frmMain.SaveFileDialog1.FileName = DateTime.Now.ToString("yyyyMMdd") & "_" & DateTime.Now.ToString("HHmmss") & ".docx"
             ' Nothing is written to disk unless the save dialog returns OK.
             If (frmMain.SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK) Then
                 frmProgress.Show()
