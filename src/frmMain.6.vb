@@ -24,12 +24,14 @@ Partial Public Class frmMain
         ' Button bitmaps are loaded from the jpg folder beside the program: -01 for the active
         ' view and -02 for the others. A missing file is ignored and leaves the earlier images in
         ' place.
+        Dim oldImages() As Image = {btnPatient.Image, btnGraph.Image, btnTable.Image}
         Try
             btnPatient.Image = Image.FromFile(Application.StartupPath & "\jpg\patient-01.bmp")
             btnGraph.Image = Image.FromFile(Application.StartupPath & "\jpg\graph-02.bmp")
             btnTable.Image = Image.FromFile(Application.StartupPath & "\jpg\table-02.bmp")
         Catch
         End Try
+        DisposeReplacedImages(oldImages, btnPatient.Image, btnGraph.Image, btnTable.Image)
         ' Printing is offered only while a patient is current.
         If PatientBindingSource.Position = -1 Then
             btnPrint.Enabled = False
@@ -64,12 +66,14 @@ Partial Public Class frmMain
                 Button3.Visible = True
             End If
         End If
+        Dim oldImages() As Image = {btnPatient.Image, btnGraph.Image, btnTable.Image}
         Try
             btnPatient.Image = Image.FromFile(Application.StartupPath & "\jpg\patient-02.bmp")
             btnGraph.Image = Image.FromFile(Application.StartupPath & "\jpg\graph-01.bmp")
             btnTable.Image = Image.FromFile(Application.StartupPath & "\jpg\table-02.bmp")
         Catch
         End Try
+        DisposeReplacedImages(oldImages, btnPatient.Image, btnGraph.Image, btnTable.Image)
         Me.TabControl1.SelectTab(1)
         ' On the first visit or after a reset, all readings are selected and FActivegraph becomes
         ' 1, so later visits keep the chosen chart.
@@ -102,12 +106,14 @@ Partial Public Class frmMain
         Button2.Visible = False
         Button3.Visible = False
         frmCalendar1.Hide()
+        Dim oldImages() As Image = {btnPatient.Image, btnGraph.Image, btnTable.Image}
         Try
             btnPatient.Image = Image.FromFile(Application.StartupPath & "\jpg\patient-02.bmp")
             btnGraph.Image = Image.FromFile(Application.StartupPath & "\jpg\graph-02.bmp")
             btnTable.Image = Image.FromFile(Application.StartupPath & "\jpg\table-01.bmp")
         Catch
         End Try
+        DisposeReplacedImages(oldImages, btnPatient.Image, btnGraph.Image, btnTable.Image)
         ' Empty combo boxes get default text before SetGrid runs.
         If ComboBox9.SelectedIndex = -1 Then
             ComboBox9.Text = "00"
@@ -130,6 +136,13 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
+    End Sub
+
+    ' Disposes earlier button bitmaps that are no longer shown on any of the buttons.
+    Private Sub DisposeReplacedImages(ByVal oldImages() As Image, ByVal ParamArray current() As Image)
+        For Each img As Image In oldImages
+            If img IsNot Nothing AndAlso Array.IndexOf(current, img) < 0 Then img.Dispose()
+        Next
     End Sub
 
     ' Quit form
@@ -262,10 +275,10 @@ Partial Public Class frmMain
             FFoundrowCount = myRows.GetUpperBound(0) + 1
             ' CInt throws on empty or non-numeric text, so both window boxes must already hold
             ' numbers when this runs.
-            If CInt(txtFirst.Text) > FFoundrowCount Then txtFirst.Text = 1
-            ' The window end is clamped only when it runs past the row count. If first ends up
-            ' above last, the loop adds no columns and the chart gets no points.
-            If CInt(txtLast.Text) > FFoundrowCount Then
+            If CInt(txtFirst.Text) > FFoundrowCount Or CInt(txtFirst.Text) = 0 Then txtFirst.Text = 1
+            ' The window end is clamped only when it is zero or runs past the row count. If first
+            ' ends up above last, the loop adds no columns and the chart gets no points.
+            If CInt(txtLast.Text) > FFoundrowCount Or CInt(txtLast.Text) = 0 Then
                 If FFoundrowCount > 20 Then
                     txtLast.Text = 20
                     btnNext20.Enabled = True
