@@ -131,12 +131,12 @@ Partial Public Class frmMain
                         End If
                         ' The patient selected in the main grid replaces the first-row
                         ' default.
-                        If PatientDataGridView.CurrentRow.Index >= 0 Then
+                        If PatientDataGridView.CurrentRow IsNot Nothing AndAlso PatientDataGridView.CurrentRow.Index >= 0 Then
                             frmZone1.cboID.SelectedIndex = PatientDataGridView.CurrentRow.Index
                             frmZone2.cboID.SelectedIndex = PatientDataGridView.CurrentRow.Index
                         End If
                         iii = 0
-                        frmZone1.Temp1TableAdapter.Fill(frmZone2.PatientDataSet1.Temp1)
+                        frmZone1.Temp1TableAdapter.Fill(frmZone1.PatientDataSet1.Temp1)
                         For i = 0 To (a(1) + a(2)) * 8 - 1
                             iii += a(3 + i)
                         Next
