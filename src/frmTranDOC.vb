@@ -22,13 +22,14 @@ Public Class frmTranDOC
     ''' <summary>
     ''' This builds a landscape Word document through late-bound COM calls. Rows 1 to 5 are header
     ''' rows, row 6 holds the column headings and each reading takes one row after that. Everything
-    ''' runs inside a Try with an empty Catch, so any exception ends the export without a message.
+    ''' runs inside a Try, so any exception ends the export with a message and Word is closed.
     ''' </summary>
     Private Sub btnTranDoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTranDoc.Click
+        Dim wordApp As Object = Nothing
         Try
             ' CreateObject binds late, so no Word interop reference is needed. Word must still be
             ' installed, or this call throws.
-            Dim wordApp As Object = CreateObject("Word.Application")
+            wordApp = CreateObject("Word.Application")
             Dim tableAttach As Object
             Dim tableContent As Object
             Dim tPt() As DataRow = Nothing
@@ -418,7 +419,17 @@ Public Class frmTranDOC
                 wordApp = Nothing
                 Me.Close()
             End If
-        Catch : End Try
+        Catch ex As Exception
+            frmProgress.Close()
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If wordApp IsNot Nothing Then
+                Try
+                    wordApp.Quit(False)
+                Catch
+                End Try
+            End If
+        End Try
     End Sub
 
 
