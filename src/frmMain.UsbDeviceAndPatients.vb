@@ -115,7 +115,7 @@ Partial Public Class frmMain
             Result = HidD_GetAttributes(HIDHandle, DeviceAttributes)
             ' Only a matching device keeps its handle open. Every other handle is closed before
             ' the next interface is probed.
-            If DeviceAttributes.VendorID = 10280 And DeviceAttributes.ProductID = -28671 Then
+            If DeviceAttributes.VendorID = MyVendorID And DeviceAttributes.ProductID = MyProductID Then
                 MyDeviceDetected = True
             Else
                 MyDeviceDetected = False
