@@ -150,13 +150,13 @@ Partial Public Class frmMain
 
         ' cboFrom, cboTo の内容
 
-        If tbFrom2.Text.ToString.Length > 0 Then
-            fromlen = tbFrom2.Text.ToString.Length
-            idxSlash1 = tbFrom2.Text.ToString.IndexOf("/")
+        If tbFrom2.Text.Length > 0 Then
+            fromlen = tbFrom2.Text.Length
+            idxSlash1 = tbFrom2.Text.IndexOf("/")
             ' The search runs on the text after the first slash minus its last character, so it
             ' finds only the second slash. The result is the month's length. For "2023/4/5":
             ' fromlen 8, idxSlash1 4, idxSlash2 1.
-            idxSlash2 = tbFrom2.Text.ToString.Substring(idxSlash1 + 1, fromlen - idxSlash1 - 2).IndexOf("/")
+            idxSlash2 = tbFrom2.Text.Substring(idxSlash1 + 1, fromlen - idxSlash1 - 2).IndexOf("/")
             strdatabase = tbFrom2.Text.Substring(0, idxSlash1)
             ' One-digit months and days get a leading "0", because DATE is compared as text and
             ' only zero-padded yyyymmdd sorts by date. "2023/4/5" becomes "20230405".
@@ -169,12 +169,12 @@ Partial Public Class frmMain
             WhereFrom = " and DATE>='" + strdatabase + "'"
         End If
 
-        If tbTo2.Text.ToString.Length > 0 Then
-            tolen = tbTo2.Text.ToString.Length
-            idxSlash3 = tbTo2.Text.ToString.IndexOf("/")
+        If tbTo2.Text.Length > 0 Then
+            tolen = tbTo2.Text.Length
+            idxSlash3 = tbTo2.Text.IndexOf("/")
             ' Same parsing as the From date: idxSlash4 is the month's length, counted from after
             ' the first slash.
-            idxSlash4 = tbTo2.Text.ToString.Substring(idxSlash3 + 1, tolen - idxSlash3 - 2).IndexOf("/")
+            idxSlash4 = tbTo2.Text.Substring(idxSlash3 + 1, tolen - idxSlash3 - 2).IndexOf("/")
             strdatabase = tbTo2.Text.Substring(0, idxSlash3)
             If idxSlash4 = 1 Then strdatabase = strdatabase + "0"
             strdatabase = strdatabase + tbTo2.Text.Substring(idxSlash3 + 1, idxSlash4)

@@ -181,7 +181,7 @@ Partial Public Class frmMain
             PB.Width = 3628
             PB.Height = 1100
             PB.SizeMode = PictureBoxSizeMode.StretchImage
-            PB.Image = CType(bmp, Image)
+            PB.Image = bmp
 
             bmp = New Bitmap(PB.Width, PB.Height)
             rect = New Rectangle(0, 0, PB.Width, PB.Height)
@@ -193,16 +193,16 @@ Partial Public Class frmMain
             ' panel is shown.
             If FActivegraph = 3 Then '' Date between 1 and 2
                 x.Selection.TypeText(Me.PatientDataSet2.Language.Rows(Me.LanguageBindingSource.Position).Item("T1_from").ToString & "  ")
-                x.Selection.TypeText(txtFirst.Text.ToString & "  ")
+                x.Selection.TypeText(txtFirst.Text & "  ")
                 x.Selection.TypeText(Me.PatientDataSet2.Language.Rows(Me.LanguageBindingSource.Position).Item("T1_to").ToString & "  ")
-                x.Selection.TypeText(txtLast.Text.ToString)
+                x.Selection.TypeText(txtLast.Text)
                 x.Selection.TypeParagraph()
             End If
             If FActivegraph = 1 And pnlNextData.Visible = True Then '' Date between 1 and 2
                 x.Selection.TypeText(Me.PatientDataSet2.Language.Rows(Me.LanguageBindingSource.Position).Item("T1_from").ToString & "  ")
-                x.Selection.TypeText(txtfirst1.Text.ToString & "  ")
+                x.Selection.TypeText(txtfirst1.Text & "  ")
                 x.Selection.TypeText(Me.PatientDataSet2.Language.Rows(Me.LanguageBindingSource.Position).Item("T1_to").ToString & "  ")
-                x.Selection.TypeText(txtlast1.Text.ToString)
+                x.Selection.TypeText(txtlast1.Text)
                 x.Selection.TypeParagraph()
             End If
 
