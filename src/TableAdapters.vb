@@ -70,9 +70,9 @@ Namespace PatientDataSet1TableAdapters
 
     Public Class BPYEARTableAdapter
         Inherits JetTableAdapter
-        ''' <summary>One patient's yearly averages from a yyyyMMdd date on.</summary>
-        Public Function FillByFrom(ByVal dataTable As PatientDataSet1.BPYEARDataTable, ByVal patientId As String, ByVal fromDate As String) As Integer
-            Return FillWith(dataTable, "SELECT [YEAR], AVG(SYS) AS avgSYS, AVG(DIA) AS avgDIA, AVG(PULSE) AS avgPULSE FROM BP WHERE Patient_ID = ? AND [DATE] >= ? GROUP BY [YEAR] ORDER BY [YEAR]", patientId, fromDate)
+        ''' <summary>One patient's yearly averages from a yyyyMMdd date on, up to another where one is given.</summary>
+        Public Function FillByFrom(ByVal dataTable As PatientDataSet1.BPYEARDataTable, ByVal patientId As String, ByVal fromDate As String, Optional ByVal toDate As String = "99999999") As Integer
+            Return FillWith(dataTable, "SELECT [YEAR], AVG(SYS) AS avgSYS, AVG(DIA) AS avgDIA, AVG(PULSE) AS avgPULSE FROM BP WHERE Patient_ID = ? AND [DATE] >= ? AND [DATE] <= ? GROUP BY [YEAR] ORDER BY [YEAR]", patientId, fromDate, toDate)
         End Function
     End Class
 

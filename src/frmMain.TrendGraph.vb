@@ -541,7 +541,7 @@ Partial Public Class frmMain
                 FFilter = FFilter + " and DATE<='" + FormatDate(tbTo.Text, "yyyyMMdd") + "'"
                 FFilter1 = FFilter1 + " and DATE<='" + FormatDate(tbTo.Text, "yyyyMMdd") + "'"
                 FFilterTotal = FFilterTotal + " and DATE<='" + FormatDate(tbTo.Text, "yyyyMMdd") + "'"
-                BPYEARTableAdapter1.FillByFrom(Me.PatientDataSet1.BPYEAR, Me.PatientDataSet1.Patient.Rows(PatientBindingSource.Position)("Patient_ID").ToString, FormatDate(tbTo.Text, "yyyyMMdd"))
+                BPYEARTableAdapter1.FillByFrom(Me.PatientDataSet1.BPYEAR, Me.PatientDataSet1.Patient.Rows(PatientBindingSource.Position)("Patient_ID").ToString, FormatDate(tbFrom.Text, "yyyyMMdd"), FormatDate(tbTo.Text, "yyyyMMdd"))
             End If
             If rdoMorning.Checked Then FFilter = FFilter + " and TIME<='1159' and TIME>='0000'"
             If rdoEvening.Checked Then FFilter = FFilter + " and TIME>='1200' and TIME<='2359'"

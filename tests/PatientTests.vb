@@ -161,7 +161,7 @@ Public Class PatientTests
 
     <Fact>
     Public Sub ADateRangePickedForTheGraphsIsKeptInDateOrder()
-        Dim main As galdavio.frmMain = StartMainForm(SeedTwoPatients())
+        Dim main As galdavio.frmMain = StartMainForm(SeedTwoPatients("20230301", "20240315", "20250101"))
         Dim calendar As galdavio.frmCalendar1 = galdavio.My.MyProject.Forms.frmCalendar1
         main.btnGraph.PerformClick()
         main.btnFrom.PerformClick()
@@ -172,6 +172,8 @@ Public Class PatientTests
         Assert.Equal("20240305", main.tbFrom.Text)
         Assert.Equal("20240406", main.tbTo.Text)
         Assert.False(calendar.Visible)
+        ' The yearly averages keep to the range.
+        Assert.Equal({"2024"}, main.PatientDataSet1.BPYEAR.Rows.Cast(Of DataRow)().Select(Function(y) y("YEAR").ToString).ToArray())
 
         ' A To before the From is refused: the From is cleared.
         Using answer As New DialogAnswerer(DialogResult.OK)
@@ -216,6 +218,7 @@ Public Class PatientTests
                 Dim row As galdavio.PatientDataSet1.BPRow = data.BP.NewBPRow()
                 row.Patient_ID = patient
                 row._DATE = day
+                row.YEAR = day.Substring(0, 4)
                 row.TIME = "0800"
                 row.SYS = 120
                 row.DIA = 80
